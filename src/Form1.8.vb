@@ -1,0 +1,349 @@
+Imports MySql.Data
+Imports MySql.Data.MySqlClient
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Button_Create_TBck_Click(sender As Object, e As EventArgs) Handles Button_Create_TBck.Click
+        '创建 出库单表
+        If TB_Exists(TBck) Then
+            ' The existence check comes first, so CREATE TABLE is never sent for a table that is
+            ' already there.
+            MsgBox("【出库表】已存在")
+        Else
+            Try
+                ' Sets the connection's default database, so the unqualified table name in CREATE
+                ' TABLE lands there; the choice stays on the shared connection after this handler
+                ' ends.
+                cmd = New MySqlCommand("USE " & DBName, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                ' Table and column names cannot be sent as command parameters, so the DDL is built
+                ' as text.
+                Dim str6ck As String = "CREATE TABLE " & TBck & vbCrLf
+                str6ck &= "(" & vbCrLf
+                ' An order number is stored in three parts of 8, 8 and 4 characters; 出库单号1 has the
+                ' same width as 出库单编号1 in the settings table.
+                str6ck &= "出库单号1 VARCHAR(8)," & vbCrLf
+                str6ck &= "出库单号2 VARCHAR(8)," & vbCrLf 'D
+                str6ck &= "出库单号3 VARCHAR(4)," & vbCrLf 'E
+                str6ck &= "库房 VARCHAR(20)," & vbCrLf 'F
+                str6ck &= "库房经办人 VARCHAR(10)," & vbCrLf 'G
+                str6ck &= "单位 VARCHAR(20)," & vbCrLf 'H
+                str6ck &= "单位经办人 VARCHAR(10)," & vbCrLf 'I
+                str6ck &= "日期 DATE," & vbCrLf 'J
+
+                ' The (4) is only a display width; the column still takes the full INT range.
+                str6ck &= "序号 INT(4)," & vbCrLf 'K
+
+                str6ck &= "编码1 VARCHAR(10)," & vbCrLf
+                str6ck &= "编码2 VARCHAR(10)," & vbCrLf
+                str6ck &= "编码3 VARCHAR(10)," & vbCrLf
+                str6ck &= "编码4 VARCHAR(30)," & vbCrLf
+                str6ck &= "编码5 VARCHAR(30)," & vbCrLf
+                str6ck &= "编码6 VARCHAR(30)," & vbCrLf
+                str6ck &= "编码7 VARCHAR(30)," & vbCrLf
+                str6ck &= "编码8 VARCHAR(30)," & vbCrLf
+                str6ck &= "编码9 VARCHAR(30)," & vbCrLf
+                str6ck &= "编码10 VARCHAR(50)," & vbCrLf
+                str6ck &= "编码11 VARCHAR(10)," & vbCrLf
+
+                str6ck &= "数量 INT(8)," & vbCrLf 'L
+                ' DECIMAL(5,2) keeps 5 digits with 2 after the point, so the largest magnitude it
+                ' holds is 999.99.
+                str6ck &= "单价 DECIMAL(5,2)," & vbCrLf 'M
+                str6ck &= "金额 DECIMAL(5,2)," & vbCrLf 'N
+                ' The last column has no trailing comma because ");" follows; a column appended
+                ' after it needs a comma added here.
+                str6ck &= "备注 VARCHAR(50)" & vbCrLf 'O
+
+                str6ck &= ");" & vbCrLf
+
+                cmd = New MySqlCommand(str6ck, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                ' Reached only when neither the USE nor the CREATE command threw.
+                MsgBox("已成功创建【出库表】")
+
+            Catch ex As MySqlException
+                ' Only MySqlException is caught here; the message from the server is shown to the
+                ' user as it is.
+                MsgBox("创建【出库表】警告：" & ex.Message)
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button_Create_TBsg_Click(sender As Object, e As EventArgs) Handles Button_Create_TBsg.Click
+        '创建 申购单表
+        If TB_Exists(TBsg) Then
+            MsgBox("【申购表】已存在")
+        Else
+            Try
+                cmd = New MySqlCommand("USE " & DBName, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                Dim str6sg As String = "CREATE TABLE " & TBsg & vbCrLf
+                str6sg &= "(" & vbCrLf
+                str6sg &= "申购单号1 VARCHAR(8)," & vbCrLf
+                str6sg &= "申购单号2 VARCHAR(8)," & vbCrLf 'D
+                str6sg &= "申购单号3 VARCHAR(4)," & vbCrLf 'E
+                str6sg &= "申购人 VARCHAR(10)," & vbCrLf 'F
+                str6sg &= "日期 DATE," & vbCrLf 'G
+
+                str6sg &= "序号 INT(4)," & vbCrLf 'H
+
+                str6sg &= "编码1 VARCHAR(10)," & vbCrLf
+                str6sg &= "编码2 VARCHAR(10)," & vbCrLf
+                str6sg &= "编码3 VARCHAR(10)," & vbCrLf
+                str6sg &= "编码4 VARCHAR(30)," & vbCrLf
+                str6sg &= "编码5 VARCHAR(30)," & vbCrLf
+                str6sg &= "编码6 VARCHAR(30)," & vbCrLf
+                str6sg &= "编码7 VARCHAR(30)," & vbCrLf
+                str6sg &= "编码8 VARCHAR(30)," & vbCrLf
+                str6sg &= "编码9 VARCHAR(30)," & vbCrLf
+                str6sg &= "编码10 VARCHAR(50)," & vbCrLf
+                str6sg &= "编码11 VARCHAR(10)," & vbCrLf
+
+                str6sg &= "数量 INT(8)," & vbCrLf 'I
+                str6sg &= "单价 DECIMAL(5,2)," & vbCrLf
+                str6sg &= "金额 DECIMAL(5,2)," & vbCrLf
+                str6sg &= "备注 VARCHAR(50)," & vbCrLf
+
+                '增加用途栏
+                str6sg &= "用途 VARCHAR(50)" & vbCrLf
+
+                str6sg &= ");" & vbCrLf
+
+                cmd = New MySqlCommand(str6sg, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                MsgBox("已成功创建【申购表】")
+
+            Catch ex As MySqlException
+                MsgBox("创建【申购表】警告：" & ex.Message)
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button_Create_TBscrw_Click(sender As Object, e As EventArgs) Handles Button_Create_TBscrw.Click
+        '创建 生产任务
+        If TB_Exists(TBscrw) Then
+            MsgBox("【生产任务表】已存在")
+        Else
+            Try
+                cmd = New MySqlCommand("USE " & DBName, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                Dim str6scrw As String = "CREATE TABLE " & TBscrw & vbCrLf
+                str6scrw &= "(" & vbCrLf
+                str6scrw &= "生产任务单号1 VARCHAR(8)," & vbCrLf
+                str6scrw &= "生产任务单号2 VARCHAR(8)," & vbCrLf 'D
+                str6scrw &= "生产任务单号3 VARCHAR(4)," & vbCrLf 'E
+                str6scrw &= "制单人 VARCHAR(10)," & vbCrLf 'F
+                str6scrw &= "制单日期 DATE," & vbCrLf 'G
+                str6scrw &= "审核人 VARCHAR(10)," & vbCrLf 'H
+                str6scrw &= "审核日期 DATE," & vbCrLf 'I
+
+                str6scrw &= "序号 INT(4)," & vbCrLf 'J
+
+                str6scrw &= "编码1 VARCHAR(10)," & vbCrLf
+                str6scrw &= "编码2 VARCHAR(10)," & vbCrLf
+                str6scrw &= "编码3 VARCHAR(10)," & vbCrLf
+                str6scrw &= "编码4 VARCHAR(30)," & vbCrLf
+                str6scrw &= "编码5 VARCHAR(30)," & vbCrLf
+                str6scrw &= "编码6 VARCHAR(30)," & vbCrLf
+                str6scrw &= "编码7 VARCHAR(30)," & vbCrLf
+                str6scrw &= "编码8 VARCHAR(30)," & vbCrLf
+                str6scrw &= "编码9 VARCHAR(30)," & vbCrLf
+                str6scrw &= "编码10 VARCHAR(50)," & vbCrLf
+                str6scrw &= "编码11 VARCHAR(10)," & vbCrLf
+
+                str6scrw &= "订单数量 INT(8)," & vbCrLf
+                str6scrw &= "库存数量 INT(8)," & vbCrLf
+                str6scrw &= "差额数量 INT(8)," & vbCrLf 'K
+
+                '2019-07-04 任务数量可调
+                str6scrw &= "任务数量 INT(8)," & vbCrLf 'L
+
+                str6scrw &= "备注 VARCHAR(50)," & vbCrLf 'M
+
+                ' The linked sales order number uses the same 8/8/4 split as this table's own
+                ' order number.
+                str6scrw &= "关联销售单号1 VARCHAR(8)," & vbCrLf 'N
+                str6scrw &= "关联销售单号2 VARCHAR(8)," & vbCrLf 'O
+                str6scrw &= "关联销售单号3 VARCHAR(4)," & vbCrLf 'P
+
+                str6scrw &= "关联销售单序号 INT(4)," & vbCrLf 'Q
+
+                '2019-07-03
+                str6scrw &= "1批日期 DATE," & vbCrLf 'R
+                ' Batches are stored as four fixed date and quantity pairs, so one row records at
+                ' most four batches.
+                str6scrw &= "1批数量 INT(8)," & vbCrLf 'S
+                str6scrw &= "2批日期 DATE," & vbCrLf 'T
+                str6scrw &= "2批数量 INT(8)," & vbCrLf 'U
+                str6scrw &= "3批日期 DATE," & vbCrLf 'V
+                str6scrw &= "3批数量 INT(8)," & vbCrLf 'W
+                str6scrw &= "4批日期 DATE," & vbCrLf 'X
+                ' Last column, so no trailing comma before ");".
+                str6scrw &= "4批数量 INT(8)" & vbCrLf 'Y
+                str6scrw &= ");" & vbCrLf
+
+                cmd = New MySqlCommand(str6scrw, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                MsgBox("已成功创建【生产任务表】")
+
+            Catch ex As MySqlException
+                MsgBox("创建【生产任务表】警告：" & ex.Message)
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button_Create_TBscpg_Click(sender As Object, e As EventArgs) Handles Button_Create_TBscpg.Click
+        '创建 生产派工表
+        If TB_Exists(TBscpg) Then
+            MsgBox("【生产派工表】已存在")
+        Else
+            Try
+                cmd = New MySqlCommand("USE " & DBName, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                Dim str6scpg As String = "CREATE TABLE " & TBscpg & vbCrLf
+                str6scpg &= "(" & vbCrLf
+                str6scpg &= "生产任务单号1 VARCHAR(8)," & vbCrLf
+                str6scpg &= "生产任务单号2 VARCHAR(8)," & vbCrLf 'D
+                str6scpg &= "生产任务单号3 VARCHAR(4)," & vbCrLf 'E
+                str6scpg &= "序号 INT(4)," & vbCrLf 'F
+                str6scpg &= "制单人 VARCHAR(10)," & vbCrLf 'G
+                str6scpg &= "制单日期 DATE," & vbCrLf 'H
+                str6scpg &= "审核人 VARCHAR(10)," & vbCrLf 'I
+                str6scpg &= "审核日期 DATE," & vbCrLf 'J
+
+                str6scpg &= "关联任务序号 INT(4)," & vbCrLf 'K
+
+                str6scpg &= "编码1 VARCHAR(10)," & vbCrLf
+                str6scpg &= "编码2 VARCHAR(10)," & vbCrLf
+                str6scpg &= "编码3 VARCHAR(10)," & vbCrLf
+                str6scpg &= "编码4 VARCHAR(30)," & vbCrLf
+                str6scpg &= "编码5 VARCHAR(30)," & vbCrLf
+                str6scpg &= "编码6 VARCHAR(30)," & vbCrLf
+                str6scpg &= "编码7 VARCHAR(30)," & vbCrLf
+                str6scpg &= "编码8 VARCHAR(30)," & vbCrLf
+                str6scpg &= "编码9 VARCHAR(30)," & vbCrLf
+                str6scpg &= "编码10 VARCHAR(50)," & vbCrLf
+                str6scpg &= "编码11 VARCHAR(10)," & vbCrLf
+
+                str6scpg &= "工序说明 VARCHAR(50)," & vbCrLf
+                str6scpg &= "派发数量 INT(8)," & vbCrLf
+                str6scpg &= "计划完成日期 DATE," & vbCrLf
+                str6scpg &= "承接方 VARCHAR(10)," & vbCrLf
+
+                str6scpg &= "完成数量 INT(8)," & vbCrLf
+                str6scpg &= "合格数量 INT(8)," & vbCrLf
+                str6scpg &= "次品数量 INT(8)," & vbCrLf
+                str6scpg &= "废品数量 INT(8)," & vbCrLf
+
+                str6scpg &= "实际完成日期 DATE," & vbCrLf
+                str6scpg &= "质检员 VARCHAR(10)," & vbCrLf
+                str6scpg &= "质检日期 DATE," & vbCrLf
+
+                '中间关联单号
+                str6scpg &= "关联入库单号1 VARCHAR(8)," & vbCrLf
+                str6scpg &= "关联入库单号2 VARCHAR(8)," & vbCrLf
+                ' Last column, so no trailing comma before ");".
+                str6scpg &= "关联入库单号3 VARCHAR(4)" & vbCrLf
+                str6scpg &= ");" & vbCrLf
+
+                cmd = New MySqlCommand(str6scpg, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                MsgBox("已成功创建【生产派工表】")
+
+            Catch ex As MySqlException
+                MsgBox("创建【生产派工表】警告：" & ex.Message)
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button_Create_TBusercs_Click(sender As Object, e As EventArgs) Handles Button_Create_TBusercs.Click
+        '创建 用户参数表
+        If TB_Exists(TBusercs) Then
+            MsgBox("【用户参数表】已存在")
+        Else
+            Try
+                cmd = New MySqlCommand("USE " & DBName, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+
+                Dim str6usercs As String = "CREATE TABLE " & TBusercs & vbCrLf
+                str6usercs &= "(" & vbCrLf
+                str6usercs &= "云服务器地址 VARCHAR(50)," & vbCrLf
+
+                str6usercs &= "考勤表标题 VARCHAR(50)," & vbCrLf
+                str6usercs &= "考勤表编号1 VARCHAR(8)," & vbCrLf
+
+                str6usercs &= "销售单标题 VARCHAR(50)," & vbCrLf
+                str6usercs &= "销售单编号1 VARCHAR(8)," & vbCrLf
+
+                str6usercs &= "入库单标题 VARCHAR(50)," & vbCrLf
+                str6usercs &= "入库单编号1 VARCHAR(8)," & vbCrLf
+
+                str6usercs &= "出库单标题 VARCHAR(50)," & vbCrLf
+                str6usercs &= "出库单编号1 VARCHAR(8)," & vbCrLf
+
+                str6usercs &= "申购单标题 VARCHAR(50)," & vbCrLf
+                str6usercs &= "申购单编号1 VARCHAR(8)," & vbCrLf
+
+                str6usercs &= "生产任务单标题 VARCHAR(50)," & vbCrLf
+                str6usercs &= "生产任务单编号1 VARCHAR(8)," & vbCrLf
+
+                str6usercs &= "生产派工单标题 VARCHAR(50)," & vbCrLf
+                ' Last column, so no trailing comma before ");".
+                str6usercs &= "生产派工单编号1 VARCHAR(8)" & vbCrLf
+
+                str6usercs &= ");" & vbCrLf
+
+                cmd = New MySqlCommand(str6usercs, conn)
+                RowsAffected = cmd.ExecuteNonQuery()
+                MsgBox("已成功创建【用户参数表】")
+
+            Catch ex As MySqlException
+                MsgBox("创建【用户参数表】警告：" & ex.Message)
+            End Try
+        End If
+
+        '#### 检查并添加空白记录，以免无法更新
+        Dim daUsercs As MySqlDataAdapter
+        Dim dtUsercs As DataTable
+        daUsercs = New MySqlDataAdapter("select * from " & TBusercs, conn)
+        dtUsercs = New DataTable
+        daUsercs.Fill(dtUsercs)
+        ' This step runs even when the table already existed, and it inserts only when the table
+        ' holds no rows, so clicking again never adds a second default row.
+        If dtUsercs.Rows.Count > 0 Then GoTo exi6t
+
+        Dim str6userfIns As String = "INSERT INTO " & TBusercs
+        ' The column list and the VALUES list pair up by position, so a column added here needs
+        ' its value at the same place in the VALUES list.
+        str6userfIns &= "(云服务器地址, 考勤表标题, 考勤表编号1, 销售单标题, 销售单编号1, 入库单标题, 入库单编号1, 出库单标题, 出库单编号1, 申购单标题, 申购单编号1, 生产任务单标题, 生产任务单编号1, 生产派工单标题,生产派工单编号1)"
+        ' Each prefix must fit its 编号1 column of VARCHAR(8); the longest here, 'SCRWD' and
+        ' 'SCPGD', are 5 characters.
+        Dim str6userfVals As String = "VALUES('请输入云服务器地址', '考勤表', 'KQB', '销售单', 'XSD', '入库单', 'RKD', '出库单', 'CKD', '申购单', 'SGD', '生产任务单', 'SCRWD', '生产派工单', 'SCPGD')"
+        Dim str6userfCmd As String = str6userfIns & str6userfVals
+        cmd = New MySqlCommand(str6userfCmd, conn)
+        RowsAffected = cmd.ExecuteNonQuery()
+
+' Jump target used when the settings table already has a row.
+exi6t:
+
+    End Sub
+
+    Private Sub Button_XS_Reset_Click(sender As Object, e As EventArgs) Handles Button_XS_Reset.Click
+        '###2019-05-23纠正当前期间，重新设定当期
+        Set_DQJM()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    End Sub
+
+End Class
