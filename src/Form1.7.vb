@@ -408,11 +408,6 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Shared Function QuoteIdentifier(name As String) As String
-        ' Wraps the name in backticks and doubles any backtick inside it, so the name cannot close
-        ' the quote early. For example, a`b becomes `a``b`.
-        Return "`" & name.Replace("`", "``") & "`"
-    End Function
 #End Region
     '删除主数据库和数据表
 

@@ -83,6 +83,10 @@ Module Module1
 
     Public RowsAffected As Integer
 
+    Public Sub Main()
+        Application.Run(Form_Main)
+    End Sub
+
     Public Sub GetList_yg()
         Dim dta As New MySqlDataAdapter("select * from " + TBlist_yg, conn)
         RowsAffected = cmd.ExecuteNonQuery
