@@ -411,17 +411,17 @@ Partial Public Class Form1
         DataGridView_User.ColumnHeadersHeight = 40
         DataGridView_User.RowTemplate.Height = 40
         DataGridView_User.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        DataGridView_User.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        DataGridView_User.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.ColumnHeader
 
         DataGridView_XS1.ColumnHeadersHeight = 40
         DataGridView_XS1.RowTemplate.Height = 40
         DataGridView_XS1.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        DataGridView_XS1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        DataGridView_XS1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.ColumnHeader
 
         DataGridView_KF1.ColumnHeadersHeight = 40
         DataGridView_KF1.RowTemplate.Height = 40
         DataGridView_KF1.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        DataGridView_KF1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        DataGridView_KF1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.ColumnHeader
 
         Delay(100)
 

@@ -100,7 +100,7 @@ Public Class Form_BMB
         DataGridView_BM.ColumnHeadersHeight = 40
         DataGridView_BM.RowTemplate.Height = 40
         DataGridView_BM.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        DataGridView_BM.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        DataGridView_BM.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.ColumnHeader
 
         ' Filtering by fields 1 to 3 is the default. Its handler clears the descriptive
         ' checkboxes.

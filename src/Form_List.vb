@@ -15,7 +15,7 @@ Public Class Form_List
             ' Applies only to rows created after this point.
             .RowTemplate.Height = 40
             .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing	'禁止用户调整列标头高度
-            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells		'设置DataGridView控件列宽的自动调整模式  自动调整宽度并自适应。
+            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.ColumnHeader		'设置DataGridView控件列宽的自动调整模式  按列标头文字自动调整宽度。
         End With
 
     End Sub
