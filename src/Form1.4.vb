@@ -392,13 +392,13 @@ Partial Public Class Form1
         If IsNothing(userkey.GetValue(InstallKey & "_Users")) = False Then
             ComboBox_User.Items.Clear()
             '---- 用户名列表 ----
-            ReDim Userlist(Val(userkey.GetValue(InstallKey & "_Users")))
+            ReDim UserFullNamelist(Val(userkey.GetValue(InstallKey & "_Users")))
             For i = 0 To Val(userkey.GetValue(InstallKey & "_Users")) - 1
                 If IsNothing(userkey.GetValue(InstallKey & "_User" & i)) = False Then
                     ComboBox_User.Items.Add(userkey.GetValue(InstallKey & "_User" & i))
                 End If
                 If IsNothing(userkey.GetValue(InstallKey & "_UserName" & i)) = False Then
-                    Userlist(i) = userkey.GetValue(InstallKey & "_UserName" & i)
+                    UserFullNamelist(i) = userkey.GetValue(InstallKey & "_UserName" & i)
                 End If
             Next
             If IsNothing(userkey.GetValue(InstallKey & "_LastUserID")) = False Then
