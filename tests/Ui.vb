@@ -188,10 +188,15 @@ Module Ui
             For Each b In TableButtons()
                 Click(b)
             Next
-            Query("CREATE USER 'clerk'@'%' IDENTIFIED BY '" & ClerkPassword & "'; GRANT SELECT, INSERT, UPDATE, DELETE, CREATE, DROP ON *.* TO 'clerk'@'%'")
-            Query("INSERT INTO ptest.ptest_user (数据库名称, 本表名称, 本表备注, 公司名称, 发件箱smtp, 发件箱地址, 发件箱密码, 用户帐号, 收件箱地址, 用户姓名) " &
-                  "SELECT 数据库名称, 本表名称, 本表备注, 公司名称, 发件箱smtp, 发件箱地址, 发件箱密码, 'clerk', 'clerk@example.com', '店员' FROM ptest.ptest_user WHERE 用户帐号 = @p0", Admin)
+            AddAccount("clerk", ClerkPassword, "clerk@example.com", "店员")
         End If
         SignIn()
+    End Sub
+
+    ''' <summary>Test data: an account on the server and its row in the shared user table, filled as 注册 fills it.</summary>
+    Public Sub AddAccount(name As String, password As String, mailbox As String, fullName As String)
+        Query("CREATE USER '" & name & "'@'%' IDENTIFIED BY '" & password & "'; GRANT SELECT, INSERT, UPDATE, DELETE, CREATE, DROP ON *.* TO '" & name & "'@'%'")
+        Query("INSERT INTO ptest.ptest_user (数据库名称, 本表名称, 本表备注, 公司名称, 发件箱smtp, 发件箱地址, 发件箱密码, 用户帐号, 收件箱地址, 用户姓名) " &
+              "SELECT 数据库名称, 本表名称, 本表备注, 公司名称, 发件箱smtp, 发件箱地址, 发件箱密码, @p1, @p2, @p3 FROM ptest.ptest_user WHERE 用户帐号 = @p0", Admin, name, mailbox, fullName)
     End Sub
 End Module

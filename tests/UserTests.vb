@@ -57,9 +57,7 @@ Public Class UserTests
     <Fact>
     Public Sub UpdateChangesNameAndMailboxDeleteRemovesAccountAndRowAndResetEndsInItsMessage()
         Ready()
-        Query("CREATE USER 'u_edit'@'%' IDENTIFIED BY 'Edit#2026'; GRANT SELECT, INSERT, UPDATE, DELETE ON *.* TO 'u_edit'@'%'")
-        Query("INSERT INTO ptest.ptest_user (数据库名称, 本表名称, 本表备注, 公司名称, 发件箱smtp, 发件箱地址, 发件箱密码, 用户帐号, 收件箱地址, 用户姓名) " &
-              "SELECT 数据库名称, 本表名称, 本表备注, 公司名称, 发件箱smtp, 发件箱地址, 发件箱密码, 'u_edit', 'edit@example.com', '编辑' FROM ptest.ptest_user WHERE 用户帐号 = @p0", Admin)
+        AddAccount("u_edit", "Edit#2026", "edit@example.com", "编辑")
 
         Assert.Empty(SignIn("u_edit", "Edit#2026"))
         Run(Sub() Main.TabControl1.SelectedTab = Main.TabPage8)
