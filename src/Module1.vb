@@ -309,21 +309,22 @@ Module Module1
             ' Each save in Form_Usercs adds a row, so the last row returned is the one saved last.
             ' Fields are taken by position 0 to 14. If the table is empty, every setting keeps its
             ' previous value.
-            Server = dtb.Rows(dtb.Rows.Count - 1).Item(0)
-            KQB_BT = dtb.Rows(dtb.Rows.Count - 1).Item(1)
-            KQB_BH1 = dtb.Rows(dtb.Rows.Count - 1).Item(2)
-            XSD_BT = dtb.Rows(dtb.Rows.Count - 1).Item(3)
-            XSD_BH1 = dtb.Rows(dtb.Rows.Count - 1).Item(4)
-            RKD_BT = dtb.Rows(dtb.Rows.Count - 1).Item(5)
-            RKD_BH1 = dtb.Rows(dtb.Rows.Count - 1).Item(6)
-            CKD_BT = dtb.Rows(dtb.Rows.Count - 1).Item(7)
-            CKD_BH1 = dtb.Rows(dtb.Rows.Count - 1).Item(8)
-            SGD_BT = dtb.Rows(dtb.Rows.Count - 1).Item(9)
-            SGD_BH1 = dtb.Rows(dtb.Rows.Count - 1).Item(10)
-            SCRWD_BT = dtb.Rows(dtb.Rows.Count - 1).Item(11)
-            SCRWD_BH1 = dtb.Rows(dtb.Rows.Count - 1).Item(12)
-            SCPGD_BT = dtb.Rows(dtb.Rows.Count - 1).Item(13)
-            SCPGD_BH1 = dtb.Rows(dtb.Rows.Count - 1).Item(14)
+            Dim lastRow As DataRow = dtb.Rows(dtb.Rows.Count - 1)
+            Server = lastRow.Item(0)
+            KQB_BT = lastRow.Item(1)
+            KQB_BH1 = lastRow.Item(2)
+            XSD_BT = lastRow.Item(3)
+            XSD_BH1 = lastRow.Item(4)
+            RKD_BT = lastRow.Item(5)
+            RKD_BH1 = lastRow.Item(6)
+            CKD_BT = lastRow.Item(7)
+            CKD_BH1 = lastRow.Item(8)
+            SGD_BT = lastRow.Item(9)
+            SGD_BH1 = lastRow.Item(10)
+            SCRWD_BT = lastRow.Item(11)
+            SCRWD_BH1 = lastRow.Item(12)
+            SCPGD_BT = lastRow.Item(13)
+            SCPGD_BH1 = lastRow.Item(14)
         End If
     End Sub
 
