@@ -89,7 +89,7 @@ Module Module1
 
     Public Sub GetList_yg()
         Dim dta As New MySqlDataAdapter("select * from " + TBlist_yg, conn)
-        RowsAffected = cmd.ExecuteNonQuery
+        RowsAffected = dta.SelectCommand.ExecuteNonQuery
         Dim dtb As New DataTable
         dta.Fill(dtb)
         If dtb.Rows.Count > 0 Then
@@ -108,7 +108,7 @@ Module Module1
 
     Public Sub GetList_md()
         Dim dta As New MySqlDataAdapter("select * from " + TBlist_md, conn)
-        RowsAffected = cmd.ExecuteNonQuery
+        RowsAffected = dta.SelectCommand.ExecuteNonQuery
         Dim dtb As New DataTable
         dta.Fill(dtb)
         If dtb.Rows.Count > 0 Then
@@ -122,7 +122,7 @@ Module Module1
 
     Public Sub GetList_kf()
         Dim dta As New MySqlDataAdapter("select * from " + TBlist_kf, conn)
-        RowsAffected = cmd.ExecuteNonQuery
+        RowsAffected = dta.SelectCommand.ExecuteNonQuery
         Dim dtb As New DataTable
         dta.Fill(dtb)
         If dtb.Rows.Count > 0 Then
@@ -136,7 +136,7 @@ Module Module1
 
     Public Sub GetList_gh()
         Dim dta As New MySqlDataAdapter("select * from " + TBlist_gh, conn)
-        RowsAffected = cmd.ExecuteNonQuery
+        RowsAffected = dta.SelectCommand.ExecuteNonQuery
         Dim dtb As New DataTable
         dta.Fill(dtb)
         If dtb.Rows.Count > 0 Then
@@ -150,7 +150,7 @@ Module Module1
 
     Public Sub GetList_sc()
         Dim dta As New MySqlDataAdapter("select * from " + TBlist_sc, conn)
-        RowsAffected = cmd.ExecuteNonQuery
+        RowsAffected = dta.SelectCommand.ExecuteNonQuery
         Dim dtb As New DataTable
         dta.Fill(dtb)
         If dtb.Rows.Count > 0 Then
@@ -164,7 +164,7 @@ Module Module1
 
     Public Sub GetList_js()
         Dim dta As New MySqlDataAdapter("select * from " + TBlist_js, conn)
-        RowsAffected = cmd.ExecuteNonQuery
+        RowsAffected = dta.SelectCommand.ExecuteNonQuery
         Dim dtb As New DataTable
         dta.Fill(dtb)
         If dtb.Rows.Count > 0 Then
@@ -178,7 +178,7 @@ Module Module1
 
     Public Sub GetList_cw()
         Dim dta As New MySqlDataAdapter("select * from " + TBlist_cw, conn)
-        RowsAffected = cmd.ExecuteNonQuery
+        RowsAffected = dta.SelectCommand.ExecuteNonQuery
         Dim dtb As New DataTable
         dta.Fill(dtb)
         If dtb.Rows.Count > 0 Then
@@ -197,7 +197,9 @@ Module Module1
     End Sub
 
     Public Sub Open_Form_Usercs()
-        ' A fresh instance is created on every open, unlike the other forms, which are reused.
+        ' A fresh instance is created on every open, unlike the other forms, which are reused; the
+        ' previous one is disposed.
+        Form_Usercs.Dispose()
         Form_Usercs = New Form_Usercs
         Form_Usercs.Show()
     End Sub
@@ -266,7 +268,11 @@ Module Module1
                                 "VALUES(@code, @name, @email, @address, @remark)", conn)
                 Add_List_Parameters()
         End Select
-        RowsAffected = cmd.ExecuteNonQuery
+        Try
+            RowsAffected = cmd.ExecuteNonQuery
+        Catch ex As MySqlException
+            MsgBox("添加失败：" & ex.Message)
+        End Try
     End Sub
 
     Public Sub Show_List()
@@ -291,6 +297,7 @@ Module Module1
                 Da = New MySqlDataAdapter("select * from " + TBlist_cw, conn)
             Case Else
                 MsgBox("警告：未能识别的列表")
+                Exit Sub
         End Select
         Dim Dt As New DataTable
         Da.Fill(Dt)

@@ -25,6 +25,8 @@ Public Class ListAndCodeTests
             Assert.Equal({"L" & p.Item4, p.Item3, p.Item4 & "@example.com", "一号路", "备注"},
                          Query("SELECT * FROM ptest.ptest_list_" & p.Item4 & " WHERE 编码 = @p0", "L" & p.Item4).Rows.Cast(Of DataRow).Single().ItemArray)
         Next
+        list.EmailBox.Text = "finance.department@example.com"
+        Assert.Equal({"添加失败：Data too long for column '邮箱' at row 1"}, Click(list.Button_OK))
         Pick(Main.ComboBox_CW, "财务——请选择")
     End Sub
 
