@@ -343,14 +343,22 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' LoadDown stops this from running during start-up. Minimizing only closes child forms; any
-    ''' other resize rebuilds the current page, which runs its queries again.
+    ''' True from minimizing until the window comes back.
+    ''' </summary>
+    Private WasMinimized As Boolean
+
+    ''' <summary>
+    ''' LoadDown stops this from running during start-up. Minimizing only closes child forms; coming
+    ''' back from it rebuilds the current page, which opens them again and runs its queries again.
+    ''' Other resizes leave the page and what was entered on it as they are.
     ''' </summary>
     Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         If LoadDown = True Then
             If WindowState = FormWindowState.Minimized Then
                 Close_AllForm()
-            Else
+                WasMinimized = True
+            ElseIf WasMinimized Then
+                WasMinimized = False
                 Set_DQJM()
             End If
         End If

@@ -1,4 +1,4 @@
-''' <summary>The main window: its start, 检查更新, and the tabs and menus that rebuild the page.</summary>
+''' <summary>The main window: its start, 检查更新, the tabs and menus that rebuild the page, and resizing that keeps it.</summary>
 Public Class MainWindowTests
     <Fact>
     Public Sub MainWindowOpensWithItsHelpText()
@@ -47,6 +47,13 @@ Public Class MainWindowTests
         Assert.Empty(Run(Sub() Main.TabControl1.SelectedTab = Main.TabPage4))
         Assert.False(Module1.Form_List.Visible)
         Assert.EndsWith("当前操作：采购——新建申购单", Main.Text)
+
+        Page(Main.TabPage2, Main.ComboBox_XS, "销售——录入客户信息")
+        Click(Main.Button_XSKH_Append)
+        Dim width = Main.Width
+        Run(Sub() Main.Width = width - 100)
+        Assert.Equal(2, Main.DataGridView_XS1.Rows.Count)
+        Assert.Equal(width - 100, Main.Width)
 
         Page(Main.TabPage3, Main.ComboBox_KF, "库房——库房列表")
         Resize(FormWindowState.Minimized)
