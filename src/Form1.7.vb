@@ -7,9 +7,9 @@ Partial Public Class Form1
     '创建编码表及其模本表
     Private Sub Create_TBbm()
         '检查数据表是否存在
-        If TB_Exists(TBbm) Or TB_Exists(TBbm1) Then
-            ' If either table exists, nothing is created, so the two tables are only ever created
-            ' together.
+        If TB_Exists(TBbm) Then
+            ' Only the code table is checked: a template table left without it is dropped and
+            ' made again below.
             MsgBox("编码表已存在")
             Exit Sub
         End If
@@ -34,10 +34,9 @@ Partial Public Class Form1
             sqlstr += "编码9 VARCHAR(30)," & vbCrLf '型名
             sqlstr += "编码10 VARCHAR(50)," & vbCrLf '备注
             sqlstr += "编码11 VARCHAR(10)," & vbCrLf '单位
-            ' DECIMAL(5,2) holds values from -999.99 to 999.99. The same range applies to every
-            ' DECIMAL(5,2) column these tables create.
-            sqlstr += "进单价 DECIMAL(5,2)," & vbCrLf
-            sqlstr += "出单价 DECIMAL(5,2)" & vbCrLf
+            ' Prices and amounts are DECIMAL(10,2), up to 99999999.99.
+            sqlstr += "进单价 DECIMAL(10,2)," & vbCrLf
+            sqlstr += "出单价 DECIMAL(10,2)" & vbCrLf
             sqlstr += ");" & vbCrLf
 
             cmd = New MySqlCommand(sqlstr, conn)
@@ -58,7 +57,7 @@ Partial Public Class Form1
             MsgBox("已成功创建：编码表")
         Catch ex As MySqlException
             ' A failure after the first CREATE leaves TBbm in place without TBbm1. The existence
-            ' check at the top then stops every later run, because it tests both tables.
+            ' check at the top then stops every later run until TBbm is dropped.
             MsgBox("创建编码表警告：" & ex.Message)
             Exit Sub
         End Try
@@ -145,9 +144,9 @@ Partial Public Class Form1
                 sqlstr += "交货日期 DATE," & vbCrLf
                 sqlstr += "发货地址 VARCHAR(50)," & vbCrLf
                 sqlstr += "收货地址 VARCHAR(50)," & vbCrLf
-                sqlstr += "总计销售 DECIMAL(5,2)," & vbCrLf
-                sqlstr += "定金 DECIMAL(5,2)," & vbCrLf
-                sqlstr += "尾款 DECIMAL(5,2)," & vbCrLf
+                sqlstr += "总计销售 DECIMAL(10,2)," & vbCrLf
+                sqlstr += "定金 DECIMAL(10,2)," & vbCrLf
+                sqlstr += "尾款 DECIMAL(10,2)," & vbCrLf
                 sqlstr += "备注 VARCHAR(50)," & vbCrLf
                 sqlstr += "下单员 VARCHAR(10)," & vbCrLf
                 sqlstr += "制单日期 DATE" & vbCrLf
@@ -192,8 +191,8 @@ Partial Public Class Form1
                 sqlstr += "编码10 VARCHAR(50)," & vbCrLf
                 sqlstr += "编码11 VARCHAR(10)," & vbCrLf
                 sqlstr += "数量 INT(8)," & vbCrLf
-                sqlstr += "单价 DECIMAL(5,2)," & vbCrLf
-                sqlstr += "金额 DECIMAL(5,2)," & vbCrLf
+                sqlstr += "单价 DECIMAL(10,2)," & vbCrLf
+                sqlstr += "金额 DECIMAL(10,2)," & vbCrLf
                 sqlstr += "单项折扣 DECIMAL(5,2)," & vbCrLf
                 sqlstr += "备注 VARCHAR(50)" & vbCrLf
                 sqlstr += ");" & vbCrLf
@@ -222,13 +221,20 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' No USE runs here, so both tables resolve in whichever database conn has selected at the
-        ' moment. LIKE copies TBkhxx's column definitions, including the auto-increment primary
-        ' key on 序号. TBkhxx must already exist.
-        cmd = New MySqlCommand("CREATE TABLE IF Not EXISTS " & TBkhxxcc & " (Like " & TBkhxx & ");", conn)
-        RowsAffected = cmd.ExecuteNonQuery()
+        Try
+            cmd = New MySqlCommand("USE " & DBName, conn) '选择数据库
+            RowsAffected = cmd.ExecuteNonQuery()
 
-        MsgBox("成功创建：客户信息查重表")
+            ' LIKE copies TBkhxx's column definitions, including the auto-increment primary key on
+            ' 序号. TBkhxx must already exist.
+            cmd = New MySqlCommand("CREATE TABLE IF Not EXISTS " & TBkhxxcc & " (Like " & TBkhxx & ");", conn)
+            RowsAffected = cmd.ExecuteNonQuery()
+
+            MsgBox("成功创建：客户信息查重表")
+        Catch ex As MySqlException
+            MsgBox("创建客户信息查重表警告：" & ex.Message)
+            Exit Sub
+        End Try
 
     End Sub
 
@@ -248,7 +254,8 @@ Partial Public Class Form1
                         cmd.Parameters.AddWithValue("@xh", DataGridView_XS1.Item(0, XSDATA1_Row).Value)
                         ' 序号 is the primary key of the customer table, so a successful delete
                         ' affects exactly one row. A result of 0 means no row had that 序号.
-                        If cmd.ExecuteNonQuery() = 1 Then
+                        RowsAffected = cmd.ExecuteNonQuery()
+                        If RowsAffected = 1 Then
                             Dim n1 = ComboBox_XS.SelectedIndex
                             ' Nothing converts to 0 for an Integer, so this first moves the
                             ' selection to the first item. The next line then selects the query
@@ -258,7 +265,7 @@ Partial Public Class Form1
                             ComboBox_XS.SelectedIndex = ComboBox_XS.Items.IndexOf("销售——查询所有客户信息")
                             MsgBox("当前记录项已删除！")
                         Else
-                            MsgBox("删除失败！错误码：" & cmd.ExecuteNonQuery())
+                            MsgBox("删除失败！错误码：" & RowsAffected)
                             Exit Sub
                         End If
                     Catch ex As MySqlException
@@ -544,13 +551,12 @@ Partial Public Class Form1
                 sqlstr += "编码9 VARCHAR(30)," & vbCrLf
                 sqlstr += "编码10 VARCHAR(50)," & vbCrLf
                 sqlstr += "编码11 VARCHAR(10)," & vbCrLf
-                sqlstr += "进单价 DECIMAL(5,2)," & vbCrLf
-                sqlstr += "出单价 DECIMAL(5,2)," & vbCrLf
-                ' 成本金额 and 销售金额 use DECIMAL(5,2), so they are bounded at 999.99 just like the unit
-                ' prices.
+                sqlstr += "进单价 DECIMAL(10,2)," & vbCrLf
+                sqlstr += "出单价 DECIMAL(10,2)," & vbCrLf
+                ' 成本金额 and 销售金额 use DECIMAL(10,2), the same bound as the unit prices.
                 sqlstr += "数量 INT(8)," & vbCrLf
-                sqlstr += "成本金额 DECIMAL(5,2)," & vbCrLf
-                sqlstr += "销售金额 DECIMAL(5,2)," & vbCrLf
+                sqlstr += "成本金额 DECIMAL(10,2)," & vbCrLf
+                sqlstr += "销售金额 DECIMAL(10,2)," & vbCrLf
                 sqlstr += "下限数量 INT(8)," & vbCrLf
                 sqlstr += "备注 VARCHAR(50)" & vbCrLf
                 sqlstr += ");" & vbCrLf
@@ -603,8 +609,8 @@ Partial Public Class Form1
             sqlstr += "编码10 VARCHAR(50)," & vbCrLf
             sqlstr += "编码11 VARCHAR(10)," & vbCrLf
             sqlstr += "数量 INT(8)," & vbCrLf
-            sqlstr += "单价 DECIMAL(5,2)," & vbCrLf
-            sqlstr += "金额 DECIMAL(5,2)," & vbCrLf
+            sqlstr += "单价 DECIMAL(10,2)," & vbCrLf
+            sqlstr += "金额 DECIMAL(10,2)," & vbCrLf
             sqlstr += "备注 VARCHAR(50)" & vbCrLf
             sqlstr += ");" & vbCrLf
 

@@ -49,10 +49,10 @@ Partial Public Class Form1
                 str6ck &= "编码11 VARCHAR(10)," & vbCrLf
 
                 str6ck &= "数量 INT(8)," & vbCrLf 'L
-                ' DECIMAL(5,2) keeps 5 digits with 2 after the point, so the largest magnitude it
-                ' holds is 999.99.
-                str6ck &= "单价 DECIMAL(5,2)," & vbCrLf 'M
-                str6ck &= "金额 DECIMAL(5,2)," & vbCrLf 'N
+                ' DECIMAL(10,2) keeps 10 digits with 2 after the point, so the largest magnitude it
+                ' holds is 99999999.99.
+                str6ck &= "单价 DECIMAL(10,2)," & vbCrLf 'M
+                str6ck &= "金额 DECIMAL(10,2)," & vbCrLf 'N
                 ' The last column has no trailing comma because ");" follows; a column appended
                 ' after it needs a comma added here.
                 str6ck &= "备注 VARCHAR(50)" & vbCrLf 'O
@@ -105,8 +105,8 @@ Partial Public Class Form1
                 str6sg &= "编码11 VARCHAR(10)," & vbCrLf
 
                 str6sg &= "数量 INT(8)," & vbCrLf 'I
-                str6sg &= "单价 DECIMAL(5,2)," & vbCrLf
-                str6sg &= "金额 DECIMAL(5,2)," & vbCrLf
+                str6sg &= "单价 DECIMAL(10,2)," & vbCrLf
+                str6sg &= "金额 DECIMAL(10,2)," & vbCrLf
                 str6sg &= "备注 VARCHAR(50)," & vbCrLf
 
                 '增加用途栏
@@ -309,6 +309,7 @@ Partial Public Class Form1
 
             Catch ex As MySqlException
                 MsgBox("创建【用户参数表】警告：" & ex.Message)
+                Exit Sub
             End Try
         End If
 

@@ -14,17 +14,29 @@ Public Class TableTests
     <Fact>
     Public Sub EachTableButtonCreatesItsTablesOnce()
         Fresh("ptest_tables")
+        Assert.Equal({"创建客户信息查重表警告：Table 'ptest_tables.ptest_tables_khxx' doesn't exist"}, Click(Main.Button_Create_TBkhxxcc))
         Dim texts = TableButtons().SelectMany(Function(b) Click(b)).ToList()
         Assert.DoesNotContain(texts, Function(t) t.Contains("警告"))
         Assert.Equal({"bm", "bm1", "ck", "khxx", "khxxcc", "list_cw", "list_gh", "list_js", "list_kf", "list_md", "list_sc", "list_yg",
                       "rk", "scpg", "scrw", "sg", "user", "usercs", "xsd0", "xsd1", "zkc"}, Tables("ptest_tables"))
         Assert.Equal({"编码1", "名称", "型号", "单位"}, Query("SELECT 编码1, 编码4, 编码9, 编码11 FROM ptest_tables.ptest_tables_bm1").Rows.Cast(Of DataRow).Single().ItemArray)
         Assert.Equal({"请输入云服务器地址", "XSD", "SCPGD"}, Query("SELECT 云服务器地址, 销售单编号1, 生产派工单编号1 FROM ptest_tables.ptest_tables_usercs").Rows.Cast(Of DataRow).Single().ItemArray)
+        Assert.Equal({"单项折扣"}, Query("SELECT column_name FROM information_schema.columns WHERE table_schema = 'ptest_tables' AND column_type = 'decimal(5,2)'").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
 
         texts = TableButtons().SelectMany(Function(b) Click(b)).ToList()
         Assert.Equal(19, texts.Count)
         Assert.All(texts, Sub(t) Assert.EndsWith("已存在", t))
         Assert.Single(Query("SELECT 1 FROM ptest_tables.ptest_tables_usercs").Rows)
+
+        Ready()
+        SignIn("clerk", ClerkPassword)
+        Query("RENAME TABLE ptest.ptest_usercs TO ptest.usercs_kept")
+        Try
+            texts = Click(Main.Button_Create_TBusercs)
+        Finally
+            Query("RENAME TABLE ptest.usercs_kept TO ptest.ptest_usercs")
+        End Try
+        Assert.Equal({"创建【用户参数表】警告：CREATE command denied to user 'clerk'@'localhost' for table `ptest`.`ptest_usercs`"}, texts)
         SignOut()
     End Sub
 
