@@ -31,44 +31,51 @@ Partial Public Class Form1
                         If TextBox_PW1.Text <> TextBox_PW2.Text Then
                             MsgBox("您两次输入的新密码不一致，请重新输入！")
                         Else
-                            '用户创建
-                            cmd = New MySqlCommand("CREATE USER IF NOT EXISTS '" & MySqlHelper.EscapeString(ComboBox_User2.Text) & "'@'%' IDENTIFIED BY '" & MySqlHelper.EscapeString(TextBox_PW1.Text) & "';", conn)
-                            RowsAffected = cmd.ExecuteNonQuery()
-                            ' GRANT quotes the name with backticks, so embedded backticks are
-                            ' doubled rather than passed through EscapeString.
-                            cmd = New MySqlCommand("GRANT SELECT, INSERT, UPDATE, DELETE, CREATE, DROP, RELOAD ON *.* TO `" & ComboBox_User2.Text.Replace("`", "``") & "`@`%` WITH GRANT OPTION;", conn) '添加进用户管理组
-                            RowsAffected = cmd.ExecuteNonQuery()
-                            cmd = New MySqlCommand("FLUSH PRIVILEGES;", conn)
-                            RowsAffected = cmd.ExecuteNonQuery()
-                            ' Table names cannot be parameters, so TBuser is concatenated while
-                            ' every value goes through a parameter.
-                            Dim DOstr0 As String = "INSERT INTO " & TBuser & "(" & _
-                                "数据库名称,本表名称,本表备注,公司名称,发件箱smtp,发件箱地址,发件箱密码,用户帐号,收件箱地址,用户姓名" & _
-                                ")VALUES("
-                            Dim DOstr1 As String = "@DBName,@TBName,'用户权限表',@GSName,@MailFormSmtp,@MailFormAdd,@MailFormPW,@UserName,@MailToAdd,@FullName)"
-                            '添加数据行
-                            cmd = New MySqlCommand(DOstr0 & DOstr1, conn)
-                            cmd.Parameters.AddWithValue("@DBName", DBName)
-                            cmd.Parameters.AddWithValue("@TBName", TBuser)
-                            cmd.Parameters.AddWithValue("@GSName", TextBox_GSName.Text)
-                            cmd.Parameters.AddWithValue("@MailFormSmtp", TextBox_MailFormSmtp.Text)
-                            cmd.Parameters.AddWithValue("@MailFormAdd", TextBox_MailFormAdd.Text)
-                            cmd.Parameters.AddWithValue("@MailFormPW", TextBox_MailFormPW.Text)
-                            cmd.Parameters.AddWithValue("@UserName", ComboBox_User2.Text)
-                            cmd.Parameters.AddWithValue("@MailToAdd", TextBox_MailToAdd.Text)
-                            cmd.Parameters.AddWithValue("@FullName", TextBox_FullName.Text)
-                            RowsAffected = cmd.ExecuteNonQuery()
-                            ' By this point the account and its grants already exist whatever the
-                            ' insert returns. Only a successful insert refreshes the lists and
-                            ' grid and sends the notice.
-                            If RowsAffected > 0 Then
-                                GetFromTBuserAll()
-                                Button_QX.PerformClick()
-                                SendMail(Sign_MailFromSmtp, Sign_MailFromAdd, Sign_MailFromPW, TextBox_MailToAdd.Text, "用户‘" & ComboBox_User2.Text & "’已成功注册！", Sign_GSMC, Nothing)
-                                MsgBox("新用户注册成功")
-                            Else
-                                MsgBox("注册失败")
-                            End If
+                            Try
+                                '用户创建
+                                cmd = New MySqlCommand("CREATE USER IF NOT EXISTS '" & MySqlHelper.EscapeString(ComboBox_User2.Text) & "'@'%' IDENTIFIED BY '" & MySqlHelper.EscapeString(TextBox_PW1.Text) & "';", conn)
+                                RowsAffected = cmd.ExecuteNonQuery()
+                                ' GRANT quotes the name with backticks, so embedded backticks are
+                                ' doubled rather than passed through EscapeString. A user may read and
+                                ' write the tables, and RELOAD lets FLUSH PRIVILEGES follow a change of
+                                ' the user's own password; creating, dropping and granting stay with the
+                                ' administrator.
+                                cmd = New MySqlCommand("GRANT SELECT, INSERT, UPDATE, DELETE, RELOAD ON *.* TO `" & ComboBox_User2.Text.Replace("`", "``") & "`@`%`;", conn) '添加进用户管理组
+                                RowsAffected = cmd.ExecuteNonQuery()
+                                cmd = New MySqlCommand("FLUSH PRIVILEGES;", conn)
+                                RowsAffected = cmd.ExecuteNonQuery()
+                                ' Table names cannot be parameters, so TBuser is concatenated while
+                                ' every value goes through a parameter.
+                                Dim DOstr0 As String = "INSERT INTO " & TBuser & "(" & _
+                                    "数据库名称,本表名称,本表备注,公司名称,发件箱smtp,发件箱地址,发件箱密码,用户帐号,收件箱地址,用户姓名" & _
+                                    ")VALUES("
+                                Dim DOstr1 As String = "@DBName,@TBName,'用户权限表',@GSName,@MailFormSmtp,@MailFormAdd,@MailFormPW,@UserName,@MailToAdd,@FullName)"
+                                '添加数据行
+                                cmd = New MySqlCommand(DOstr0 & DOstr1, conn)
+                                cmd.Parameters.AddWithValue("@DBName", DBName)
+                                cmd.Parameters.AddWithValue("@TBName", TBuser)
+                                cmd.Parameters.AddWithValue("@GSName", TextBox_GSName.Text)
+                                cmd.Parameters.AddWithValue("@MailFormSmtp", TextBox_MailFormSmtp.Text)
+                                cmd.Parameters.AddWithValue("@MailFormAdd", TextBox_MailFormAdd.Text)
+                                cmd.Parameters.AddWithValue("@MailFormPW", TextBox_MailFormPW.Text)
+                                cmd.Parameters.AddWithValue("@UserName", ComboBox_User2.Text)
+                                cmd.Parameters.AddWithValue("@MailToAdd", TextBox_MailToAdd.Text)
+                                cmd.Parameters.AddWithValue("@FullName", TextBox_FullName.Text)
+                                RowsAffected = cmd.ExecuteNonQuery()
+                                ' By this point the account and its grants already exist whatever the
+                                ' insert returns. Only a successful insert refreshes the lists and
+                                ' grid and sends the notice.
+                                If RowsAffected > 0 Then
+                                    GetFromTBuserAll()
+                                    Button_QX.PerformClick()
+                                    SendMail(Sign_MailFromSmtp, Sign_MailFromAdd, Sign_MailFromPW, TextBox_MailToAdd.Text, "用户‘" & ComboBox_User2.Text & "’已成功注册！", Sign_GSMC, Nothing)
+                                    MsgBox("新用户注册成功")
+                                Else
+                                    MsgBox("注册失败")
+                                End If
+                            Catch ex As MySqlException
+                                MsgBox("注册失败：" & ex.Message)
+                            End Try
                         End If
                     Else
                         MsgBox("警告：填写内容不完整或不符合规范，无法注册！")
@@ -117,18 +124,22 @@ Partial Public Class Form1
                     If TextBox_FullName.Text = "" Or TextBox_MailToAdd.Text = "" Then
                         MsgBox("修改失败：姓名和收件箱地址不能为空！")
                     Else
-                        ' Name and mailbox are two separate UPDATEs, so the name can change even
-                        ' if the second statement fails.
-                        cmd = New MySqlCommand("UPDATE " & TBuser & " SET 用户姓名=@FullName WHERE 用户帐号=@UserName;", conn)
-                        cmd.Parameters.AddWithValue("@FullName", TextBox_FullName.Text)
-                        cmd.Parameters.AddWithValue("@UserName", ComboBox_User2.Text)
-                        RowsAffected = cmd.ExecuteNonQuery()
-                        cmd = New MySqlCommand("UPDATE " & TBuser & " SET 收件箱地址=@MailToAdd WHERE 用户帐号=@UserName;", conn)
-                        cmd.Parameters.AddWithValue("@MailToAdd", TextBox_MailToAdd.Text)
-                        cmd.Parameters.AddWithValue("@UserName", ComboBox_User2.Text)
-                        RowsAffected = cmd.ExecuteNonQuery()
-                        SendMail(Sign_MailFromSmtp, Sign_MailFromAdd, Sign_MailFromPW, TextBox_MailToAdd.Text, "用户‘" & ComboBox_User2.Text & "’,您的信息已经修改！", Sign_GSMC, Nothing)
-                        MsgBox("当前用户的姓名和收件箱地址已更新！")
+                        Try
+                            ' Name and mailbox are two separate UPDATEs, so the name can change even
+                            ' if the second statement fails.
+                            cmd = New MySqlCommand("UPDATE " & TBuser & " SET 用户姓名=@FullName WHERE 用户帐号=@UserName;", conn)
+                            cmd.Parameters.AddWithValue("@FullName", TextBox_FullName.Text)
+                            cmd.Parameters.AddWithValue("@UserName", ComboBox_User2.Text)
+                            RowsAffected = cmd.ExecuteNonQuery()
+                            cmd = New MySqlCommand("UPDATE " & TBuser & " SET 收件箱地址=@MailToAdd WHERE 用户帐号=@UserName;", conn)
+                            cmd.Parameters.AddWithValue("@MailToAdd", TextBox_MailToAdd.Text)
+                            cmd.Parameters.AddWithValue("@UserName", ComboBox_User2.Text)
+                            RowsAffected = cmd.ExecuteNonQuery()
+                            SendMail(Sign_MailFromSmtp, Sign_MailFromAdd, Sign_MailFromPW, TextBox_MailToAdd.Text, "用户‘" & ComboBox_User2.Text & "’,您的信息已经修改！", Sign_GSMC, Nothing)
+                            MsgBox("当前用户的姓名和收件箱地址已更新！")
+                        Catch ex As MySqlException
+                            MsgBox("修改失败：" & ex.Message)
+                        End Try
                     End If
                     '密码修改
                     If TextBox_PW1.Text <> "" Or TextBox_PW2.Text <> "" Then
@@ -283,8 +294,8 @@ Partial Public Class Form1
                 Try
                     Dim DOstr0 As String = "INSERT INTO " & TBxsd0 & "(" & _
                             "销售单号1, 销售单号2, 销售单号3,门店,客户,设计,业务,会员,下单日期,交货日期,发货地址,收货地址,总计销售,定金,尾款,备注,下单员,制单日期)"
-                    ' The sales order is one row built from the form fields, not from the grid.
-                    ' All values are sent as text.
+                    ' The order's header is one row built from the form fields; its lines follow
+                    ' from the grid. All values are sent as text.
                     Dim DOstr1 As String = "VALUES(@xsdh1,@xsdh2,@xsdh3,@md,@khmc,"
                     Dim DOstr2 As String = "@sj,@yw,@hy,@xdrq,@jhrq,@fhdz,@shdz,"
                     Dim DOstr3 As String = "@zj,@dj,@wk,@bz,@xdy,@zdrq)"
@@ -308,8 +319,23 @@ Partial Public Class Form1
                     cmd.Parameters.AddWithValue("@xdy", TextBox_XSXDY.Text)
                     cmd.Parameters.AddWithValue("@zdrq", XsMakeDateTextBox.Text)
                     RowsAffected = cmd.ExecuteNonQuery()
+                    ' Each grid line, placeholder row skipped, goes to TBxsd1 under the order's
+                    ' number: grid columns 0 to 14 are 序号, 编码1 to 编码11, 数量, 单价 and 金额,
+                    ' and an empty cell is sent as NULL.
+                    For i = 0 To DataGridView_XS1.Rows.Count - 2
+                        cmd = New MySqlCommand("INSERT INTO " & TBxsd1 & "(销售单号1, 销售单号2, 销售单号3, 序号, 编码1, 编码2, 编码3, 编码4, 编码5, 编码6, 编码7, 编码8, 编码9, 编码10, 编码11, 数量, 单价, 金额)" & _
+                                "VALUES(@xsdh1,@xsdh2,@xsdh3,@v0,@v1,@v2,@v3,@v4,@v5,@v6,@v7,@v8,@v9,@v10,@v11,@v12,@v13,@v14)", conn)
+                        cmd.Parameters.AddWithValue("@xsdh1", ComboBox_xsdh1.Text)
+                        cmd.Parameters.AddWithValue("@xsdh2", ComboBox_xsdh2.Text)
+                        cmd.Parameters.AddWithValue("@xsdh3", ComboBox_xsdh3.Text)
+                        For k = 0 To 14
+                            cmd.Parameters.AddWithValue("@v" & k, DataGridView_XS1(k, i).Value)
+                        Next
+                        RowsAffected = cmd.ExecuteNonQuery()
+                    Next
                     MsgBox("【新建销售单】上传成功！")
-                    ' The grid is cleared only after the insert returns without an exception.
+                    ' The grid is cleared only after the header and every line are inserted
+                    ' without an exception.
                     DataGridView_XS1.Rows.Clear()
                 Catch ex As Exception
                     If Button_SignOut.Visible Then

@@ -34,12 +34,13 @@ Public Class SalesTests
         Main.TextBox_XSXDRQ.Text = Now.ToString("yyyy-MM-dd")
         Main.TextBox_XSJHRQ.Text = Now.AddDays(7).ToString("yyyy-MM-dd")
         Main.XsMakeDateTextBox.Text = Now.ToString("yyyy-MM-dd")
-        Main.TextBox_XSZJ.Text = "100"
-        Main.TextBox_XSDJ.Text = "30"
-        Main.TextBox_XSWK.Text = "70"
+        Main.TextBox_XSZJ.Text = "1200"
+        Main.TextBox_XSDJ.Text = "360"
+        Main.TextBox_XSWK.Text = "840"
         Assert.Equal({"【新建销售单】上传成功！"}, Click(Main.Button_XS_UP))
         Assert.Equal(1, Main.DataGridView_XS1.Rows.Count)
-        Assert.Equal({"一号店", "王先生", "100.00"}, Query("SELECT 门店, 客户, 总计销售 FROM ptest.ptest_xsd0 WHERE 销售单号2 = @p0 AND 销售单号3 = '1'", today).Rows.Cast(Of DataRow).Single().ItemArray.Select(Function(v) CStr(v)))
+        Assert.Equal({"一号店", "王先生", "1200.00"}, Query("SELECT 门店, 客户, 总计销售 FROM ptest.ptest_xsd0 WHERE 销售单号2 = @p0 AND 销售单号3 = '1'", today).Rows.Cast(Of DataRow).Single().ItemArray.Select(Function(v) CStr(v)))
+        Assert.Equal({"1", "XS1", "002", "桌子"}, Query("SELECT 序号, 编码1, 编码3, 编码4 FROM ptest.ptest_xsd1 WHERE 销售单号2 = @p0 AND 销售单号3 = '1'", today).Rows.Cast(Of DataRow).Single().ItemArray.Select(Function(v) CStr(v)))
 
         AddCode("XS1", "A", "001", "椅子")
         Assert.Equal(2, Main.DataGridView_XS1.Rows.Count)

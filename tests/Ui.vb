@@ -25,7 +25,7 @@ Module Ui
                 For Each name In {Db, Db & "_open", Db & "_tables", Db & "_drop", Db & "_bare", Db & "_none"}
                     Query("DROP DATABASE IF EXISTS " & name)
                 Next
-                Query("DROP USER IF EXISTS 'clerk'@'%', 'u_new'@'%', 'u_edit'@'%', 'u_norow'@'%'")
+                Query("DROP USER IF EXISTS 'clerk'@'%', 'u_new'@'%', 'u_long'@'%', 'u_edit'@'%', 'u_norow'@'%'")
                 Module1.Form_Main.Show()
                 Application.DoEvents()
             End If
@@ -193,9 +193,9 @@ Module Ui
         SignIn()
     End Sub
 
-    ''' <summary>Test data: an account on the server and its row in the shared user table, filled as 注册 fills it.</summary>
+    ''' <summary>Test data: an account on the server, with the rights 注册 grants, and its row in the shared user table, filled as 注册 fills it.</summary>
     Public Sub AddAccount(name As String, password As String, mailbox As String, fullName As String)
-        Query("CREATE USER '" & name & "'@'%' IDENTIFIED BY '" & password & "'; GRANT SELECT, INSERT, UPDATE, DELETE, CREATE, DROP ON *.* TO '" & name & "'@'%'")
+        Query("CREATE USER '" & name & "'@'%' IDENTIFIED BY '" & password & "'; GRANT SELECT, INSERT, UPDATE, DELETE, RELOAD ON *.* TO '" & name & "'@'%'")
         Query("INSERT INTO ptest.ptest_user (数据库名称, 本表名称, 本表备注, 公司名称, 发件箱smtp, 发件箱地址, 发件箱密码, 用户帐号, 收件箱地址, 用户姓名) " &
               "SELECT 数据库名称, 本表名称, 本表备注, 公司名称, 发件箱smtp, 发件箱地址, 发件箱密码, @p1, @p2, @p3 FROM ptest.ptest_user WHERE 用户帐号 = @p0", Admin, name, mailbox, fullName)
     End Sub

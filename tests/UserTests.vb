@@ -49,9 +49,16 @@ Public Class UserTests
         Assert.Contains("To: new@example.com", Mail(Sub() texts = Click(Main.Button_OK)))
         Assert.Equal({"新用户注册成功"}, texts)
         Assert.True(OnServer("u_new"))
+        Assert.Equal({"N", "N", "N"}, Query("SELECT Create_priv, Drop_priv, Grant_priv FROM mysql.user WHERE user = 'u_new'").Rows(0).ItemArray)
         Assert.Equal({"新人", "new@example.com"}, Accounts("u_new").Rows(0).ItemArray)
         Assert.Contains("u_new", Main.ComboBox_User.Items.Cast(Of String)())
         Assert.Contains("u_new", CType(Main.DataGridView_User.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("用户帐号"))))
+
+        Main.ComboBox_User2.Text = "u_long"
+        Main.TextBox_FullName.Text = "一二三四五六七八九十百"
+        SecondCode()
+        Assert.Equal({"注册失败：Data too long for column '用户姓名' at row 1"}, Click(Main.Button_OK))
+        Assert.Empty(Accounts("u_long").Rows)
     End Sub
 
     <Fact>
@@ -63,6 +70,9 @@ Public Class UserTests
         Run(Sub() Main.TabControl1.SelectedTab = Main.TabPage8)
         Click(Main.Label_MUP)
         Assert.Equal({"u_edit", "编辑", "edit@example.com"}, {Main.ComboBox_User2.Text, Main.TextBox_FullName.Text, Main.TextBox_MailToAdd.Text})
+        Main.TextBox_FullName.Text = "一二三四五六七八九十百"
+        SecondCode()
+        Assert.Matches("^修改失败：Data too long for column '用户姓名' at row \d+$", Assert.Single(Click(Main.Button_OK)))
         Main.TextBox_FullName.Text = "改名"
         Main.TextBox_MailToAdd.Text = "edit2@example.com"
         Main.TextBox_PW0.Text = "wrong"
