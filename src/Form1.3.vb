@@ -57,8 +57,8 @@ Partial Public Class Form1
             Dim bytes(3) As Byte
             rd.GetBytes(bytes)
             ' Mod 900000 keeps the draw in 0..899999 before the offset is added; for example, a
-            ' raw value of 1,000,000 gives 100000, plus 99999, which is 199999.
-            Return 99999 + CInt(BitConverter.ToUInt32(bytes, 0) Mod 900000UI)
+            ' raw value of 1,000,000 gives 100000, plus 100000, which is 200000.
+            Return 100000 + CInt(BitConverter.ToUInt32(bytes, 0) Mod 900000UI)
         End Using
     End Function
 
@@ -107,6 +107,7 @@ Partial Public Class Form1
         Finally
             ' Disposing the message also releases the attachment files.
             msg.Dispose()
+            client.Dispose()
         End Try
     End Function
 

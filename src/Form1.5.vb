@@ -274,6 +274,7 @@ Partial Public Class Form1
                 RowsAffected = cmd.ExecuteNonQuery
             Catch ex As MySqlException
                 MsgBox("创建新数据库警告：" & ex.Message)
+                Exit Sub
             End Try
         End If
         If TB_Exists(TBuser) Then
@@ -347,11 +348,12 @@ Partial Public Class Form1
                 RowsAffected = cmd.ExecuteNonQuery
             Catch ex As MySqlException
                 MsgBox("创建用户权限表警告：" & ex.Message)
+                Exit Sub
             End Try
         End If
         '刷新登录
         Button_SignOut.Enabled = True
-        Button_SignOut.PerformClick()
+        Button_SignOut_Click(Button_SignOut, EventArgs.Empty)
         MsgBox("开户成功，请重新登录！")
     End Sub
 
@@ -383,7 +385,7 @@ Partial Public Class Form1
                     MsgBox("发送失败，请检查收件箱地址")
                 End If
         End Select
-        TextBox_YZM.Text = ""
+        TextBox_YZM2.Text = ""
         TextBox_YZM2.Focus()
     End Sub
 
