@@ -37,9 +37,9 @@ Partial Public Class Form1
                                 RowsAffected = cmd.ExecuteNonQuery()
                                 ' GRANT quotes the name with backticks, so embedded backticks are
                                 ' doubled rather than passed through EscapeString. A user may read and
-                                ' write the tables, and RELOAD lets FLUSH PRIVILEGES follow a change of
-                                ' the user's own password; creating, dropping and granting stay with the
-                                ' administrator.
+                                ' write table rows on the server (sign-in opens the mysql database), and
+                                ' RELOAD lets FLUSH PRIVILEGES follow a change of the user's own
+                                ' password; creating, dropping and granting stay with the administrator.
                                 cmd = New MySqlCommand("GRANT SELECT, INSERT, UPDATE, DELETE, RELOAD ON *.* TO `" & ComboBox_User2.Text.Replace("`", "``") & "`@`%`;", conn) '添加进用户管理组
                                 RowsAffected = cmd.ExecuteNonQuery()
                                 cmd = New MySqlCommand("FLUSH PRIVILEGES;", conn)
@@ -294,8 +294,8 @@ Partial Public Class Form1
                 Try
                     Dim DOstr0 As String = "INSERT INTO " & TBxsd0 & "(" & _
                             "销售单号1, 销售单号2, 销售单号3,门店,客户,设计,业务,会员,下单日期,交货日期,发货地址,收货地址,总计销售,定金,尾款,备注,下单员,制单日期)"
-                    ' The order's header is one row built from the form fields; its lines follow
-                    ' from the grid. All values are sent as text.
+                    ' The order's header is one row built from the form fields, every value sent as
+                    ' text; its lines follow from the grid.
                     Dim DOstr1 As String = "VALUES(@xsdh1,@xsdh2,@xsdh3,@md,@khmc,"
                     Dim DOstr2 As String = "@sj,@yw,@hy,@xdrq,@jhrq,@fhdz,@shdz,"
                     Dim DOstr3 As String = "@zj,@dj,@wk,@bz,@xdy,@zdrq)"
