@@ -20,46 +20,46 @@ Partial Public Class Form1
 
                 ' Table and column names cannot be sent as command parameters, so the DDL is built
                 ' as text.
-                Dim str6ck As String = "CREATE TABLE " & TBck & vbCrLf
-                str6ck &= "(" & vbCrLf
+                Dim sqlstr As String = "CREATE TABLE " & TBck & vbCrLf
+                sqlstr &= "(" & vbCrLf
                 ' An order number is stored in three parts of 8, 8 and 4 characters; 出库单号1 has the
                 ' same width as 出库单编号1 in the settings table.
-                str6ck &= "出库单号1 VARCHAR(8)," & vbCrLf
-                str6ck &= "出库单号2 VARCHAR(8)," & vbCrLf 'D
-                str6ck &= "出库单号3 VARCHAR(4)," & vbCrLf 'E
-                str6ck &= "库房 VARCHAR(20)," & vbCrLf 'F
-                str6ck &= "库房经办人 VARCHAR(10)," & vbCrLf 'G
-                str6ck &= "单位 VARCHAR(20)," & vbCrLf 'H
-                str6ck &= "单位经办人 VARCHAR(10)," & vbCrLf 'I
-                str6ck &= "日期 DATE," & vbCrLf 'J
+                sqlstr &= "出库单号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "出库单号2 VARCHAR(8)," & vbCrLf 'D
+                sqlstr &= "出库单号3 VARCHAR(4)," & vbCrLf 'E
+                sqlstr &= "库房 VARCHAR(20)," & vbCrLf 'F
+                sqlstr &= "库房经办人 VARCHAR(10)," & vbCrLf 'G
+                sqlstr &= "单位 VARCHAR(20)," & vbCrLf 'H
+                sqlstr &= "单位经办人 VARCHAR(10)," & vbCrLf 'I
+                sqlstr &= "日期 DATE," & vbCrLf 'J
 
                 ' The (4) is only a display width; the column still takes the full INT range.
-                str6ck &= "序号 INT(4)," & vbCrLf 'K
+                sqlstr &= "序号 INT(4)," & vbCrLf 'K
 
-                str6ck &= "编码1 VARCHAR(10)," & vbCrLf
-                str6ck &= "编码2 VARCHAR(10)," & vbCrLf
-                str6ck &= "编码3 VARCHAR(10)," & vbCrLf
-                str6ck &= "编码4 VARCHAR(30)," & vbCrLf
-                str6ck &= "编码5 VARCHAR(30)," & vbCrLf
-                str6ck &= "编码6 VARCHAR(30)," & vbCrLf
-                str6ck &= "编码7 VARCHAR(30)," & vbCrLf
-                str6ck &= "编码8 VARCHAR(30)," & vbCrLf
-                str6ck &= "编码9 VARCHAR(30)," & vbCrLf
-                str6ck &= "编码10 VARCHAR(50)," & vbCrLf
-                str6ck &= "编码11 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码1 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码2 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码3 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码4 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码5 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码6 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码7 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码8 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码9 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码10 VARCHAR(50)," & vbCrLf
+                sqlstr &= "编码11 VARCHAR(10)," & vbCrLf
 
-                str6ck &= "数量 INT(8)," & vbCrLf 'L
+                sqlstr &= "数量 INT(8)," & vbCrLf 'L
                 ' DECIMAL(10,2) keeps 10 digits with 2 after the point, so the largest magnitude it
                 ' holds is 99999999.99.
-                str6ck &= "单价 DECIMAL(10,2)," & vbCrLf 'M
-                str6ck &= "金额 DECIMAL(10,2)," & vbCrLf 'N
+                sqlstr &= "单价 DECIMAL(10,2)," & vbCrLf 'M
+                sqlstr &= "金额 DECIMAL(10,2)," & vbCrLf 'N
                 ' The last column has no trailing comma because ");" follows; a column appended
                 ' after it needs a comma added here.
-                str6ck &= "备注 VARCHAR(50)" & vbCrLf 'O
+                sqlstr &= "备注 VARCHAR(50)" & vbCrLf 'O
 
-                str6ck &= ");" & vbCrLf
+                sqlstr &= ");" & vbCrLf
 
-                cmd = New MySqlCommand(str6ck, conn)
+                cmd = New MySqlCommand(sqlstr, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
 
                 ' Reached only when neither the USE nor the CREATE command threw.
@@ -82,39 +82,39 @@ Partial Public Class Form1
                 cmd = New MySqlCommand("USE " & DBName, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
 
-                Dim str6sg As String = "CREATE TABLE " & TBsg & vbCrLf
-                str6sg &= "(" & vbCrLf
-                str6sg &= "申购单号1 VARCHAR(8)," & vbCrLf
-                str6sg &= "申购单号2 VARCHAR(8)," & vbCrLf 'D
-                str6sg &= "申购单号3 VARCHAR(4)," & vbCrLf 'E
-                str6sg &= "申购人 VARCHAR(10)," & vbCrLf 'F
-                str6sg &= "日期 DATE," & vbCrLf 'G
+                Dim sqlstr As String = "CREATE TABLE " & TBsg & vbCrLf
+                sqlstr &= "(" & vbCrLf
+                sqlstr &= "申购单号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "申购单号2 VARCHAR(8)," & vbCrLf 'D
+                sqlstr &= "申购单号3 VARCHAR(4)," & vbCrLf 'E
+                sqlstr &= "申购人 VARCHAR(10)," & vbCrLf 'F
+                sqlstr &= "日期 DATE," & vbCrLf 'G
 
-                str6sg &= "序号 INT(4)," & vbCrLf 'H
+                sqlstr &= "序号 INT(4)," & vbCrLf 'H
 
-                str6sg &= "编码1 VARCHAR(10)," & vbCrLf
-                str6sg &= "编码2 VARCHAR(10)," & vbCrLf
-                str6sg &= "编码3 VARCHAR(10)," & vbCrLf
-                str6sg &= "编码4 VARCHAR(30)," & vbCrLf
-                str6sg &= "编码5 VARCHAR(30)," & vbCrLf
-                str6sg &= "编码6 VARCHAR(30)," & vbCrLf
-                str6sg &= "编码7 VARCHAR(30)," & vbCrLf
-                str6sg &= "编码8 VARCHAR(30)," & vbCrLf
-                str6sg &= "编码9 VARCHAR(30)," & vbCrLf
-                str6sg &= "编码10 VARCHAR(50)," & vbCrLf
-                str6sg &= "编码11 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码1 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码2 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码3 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码4 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码5 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码6 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码7 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码8 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码9 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码10 VARCHAR(50)," & vbCrLf
+                sqlstr &= "编码11 VARCHAR(10)," & vbCrLf
 
-                str6sg &= "数量 INT(8)," & vbCrLf 'I
-                str6sg &= "单价 DECIMAL(10,2)," & vbCrLf
-                str6sg &= "金额 DECIMAL(10,2)," & vbCrLf
-                str6sg &= "备注 VARCHAR(50)," & vbCrLf
+                sqlstr &= "数量 INT(8)," & vbCrLf 'I
+                sqlstr &= "单价 DECIMAL(10,2)," & vbCrLf
+                sqlstr &= "金额 DECIMAL(10,2)," & vbCrLf
+                sqlstr &= "备注 VARCHAR(50)," & vbCrLf
 
                 '增加用途栏
-                str6sg &= "用途 VARCHAR(50)" & vbCrLf
+                sqlstr &= "用途 VARCHAR(50)" & vbCrLf
 
-                str6sg &= ");" & vbCrLf
+                sqlstr &= ");" & vbCrLf
 
-                cmd = New MySqlCommand(str6sg, conn)
+                cmd = New MySqlCommand(sqlstr, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
 
                 MsgBox("已成功创建【申购表】")
@@ -134,62 +134,62 @@ Partial Public Class Form1
                 cmd = New MySqlCommand("USE " & DBName, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
 
-                Dim str6scrw As String = "CREATE TABLE " & TBscrw & vbCrLf
-                str6scrw &= "(" & vbCrLf
-                str6scrw &= "生产任务单号1 VARCHAR(8)," & vbCrLf
-                str6scrw &= "生产任务单号2 VARCHAR(8)," & vbCrLf 'D
-                str6scrw &= "生产任务单号3 VARCHAR(4)," & vbCrLf 'E
-                str6scrw &= "制单人 VARCHAR(10)," & vbCrLf 'F
-                str6scrw &= "制单日期 DATE," & vbCrLf 'G
-                str6scrw &= "审核人 VARCHAR(10)," & vbCrLf 'H
-                str6scrw &= "审核日期 DATE," & vbCrLf 'I
+                Dim sqlstr As String = "CREATE TABLE " & TBscrw & vbCrLf
+                sqlstr &= "(" & vbCrLf
+                sqlstr &= "生产任务单号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "生产任务单号2 VARCHAR(8)," & vbCrLf 'D
+                sqlstr &= "生产任务单号3 VARCHAR(4)," & vbCrLf 'E
+                sqlstr &= "制单人 VARCHAR(10)," & vbCrLf 'F
+                sqlstr &= "制单日期 DATE," & vbCrLf 'G
+                sqlstr &= "审核人 VARCHAR(10)," & vbCrLf 'H
+                sqlstr &= "审核日期 DATE," & vbCrLf 'I
 
-                str6scrw &= "序号 INT(4)," & vbCrLf 'J
+                sqlstr &= "序号 INT(4)," & vbCrLf 'J
 
-                str6scrw &= "编码1 VARCHAR(10)," & vbCrLf
-                str6scrw &= "编码2 VARCHAR(10)," & vbCrLf
-                str6scrw &= "编码3 VARCHAR(10)," & vbCrLf
-                str6scrw &= "编码4 VARCHAR(30)," & vbCrLf
-                str6scrw &= "编码5 VARCHAR(30)," & vbCrLf
-                str6scrw &= "编码6 VARCHAR(30)," & vbCrLf
-                str6scrw &= "编码7 VARCHAR(30)," & vbCrLf
-                str6scrw &= "编码8 VARCHAR(30)," & vbCrLf
-                str6scrw &= "编码9 VARCHAR(30)," & vbCrLf
-                str6scrw &= "编码10 VARCHAR(50)," & vbCrLf
-                str6scrw &= "编码11 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码1 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码2 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码3 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码4 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码5 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码6 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码7 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码8 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码9 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码10 VARCHAR(50)," & vbCrLf
+                sqlstr &= "编码11 VARCHAR(10)," & vbCrLf
 
-                str6scrw &= "订单数量 INT(8)," & vbCrLf
-                str6scrw &= "库存数量 INT(8)," & vbCrLf
-                str6scrw &= "差额数量 INT(8)," & vbCrLf 'K
+                sqlstr &= "订单数量 INT(8)," & vbCrLf
+                sqlstr &= "库存数量 INT(8)," & vbCrLf
+                sqlstr &= "差额数量 INT(8)," & vbCrLf 'K
 
                 '2019-07-04 任务数量可调
-                str6scrw &= "任务数量 INT(8)," & vbCrLf 'L
+                sqlstr &= "任务数量 INT(8)," & vbCrLf 'L
 
-                str6scrw &= "备注 VARCHAR(50)," & vbCrLf 'M
+                sqlstr &= "备注 VARCHAR(50)," & vbCrLf 'M
 
                 ' The linked sales order number uses the same 8/8/4 split as this table's own
                 ' order number.
-                str6scrw &= "关联销售单号1 VARCHAR(8)," & vbCrLf 'N
-                str6scrw &= "关联销售单号2 VARCHAR(8)," & vbCrLf 'O
-                str6scrw &= "关联销售单号3 VARCHAR(4)," & vbCrLf 'P
+                sqlstr &= "关联销售单号1 VARCHAR(8)," & vbCrLf 'N
+                sqlstr &= "关联销售单号2 VARCHAR(8)," & vbCrLf 'O
+                sqlstr &= "关联销售单号3 VARCHAR(4)," & vbCrLf 'P
 
-                str6scrw &= "关联销售单序号 INT(4)," & vbCrLf 'Q
+                sqlstr &= "关联销售单序号 INT(4)," & vbCrLf 'Q
 
                 '2019-07-03
-                str6scrw &= "1批日期 DATE," & vbCrLf 'R
+                sqlstr &= "1批日期 DATE," & vbCrLf 'R
                 ' Batches are stored as four fixed date and quantity pairs, so one row records at
                 ' most four batches.
-                str6scrw &= "1批数量 INT(8)," & vbCrLf 'S
-                str6scrw &= "2批日期 DATE," & vbCrLf 'T
-                str6scrw &= "2批数量 INT(8)," & vbCrLf 'U
-                str6scrw &= "3批日期 DATE," & vbCrLf 'V
-                str6scrw &= "3批数量 INT(8)," & vbCrLf 'W
-                str6scrw &= "4批日期 DATE," & vbCrLf 'X
+                sqlstr &= "1批数量 INT(8)," & vbCrLf 'S
+                sqlstr &= "2批日期 DATE," & vbCrLf 'T
+                sqlstr &= "2批数量 INT(8)," & vbCrLf 'U
+                sqlstr &= "3批日期 DATE," & vbCrLf 'V
+                sqlstr &= "3批数量 INT(8)," & vbCrLf 'W
+                sqlstr &= "4批日期 DATE," & vbCrLf 'X
                 ' Last column, so no trailing comma before ");".
-                str6scrw &= "4批数量 INT(8)" & vbCrLf 'Y
-                str6scrw &= ");" & vbCrLf
+                sqlstr &= "4批数量 INT(8)" & vbCrLf 'Y
+                sqlstr &= ");" & vbCrLf
 
-                cmd = New MySqlCommand(str6scrw, conn)
+                cmd = New MySqlCommand(sqlstr, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
 
                 MsgBox("已成功创建【生产任务表】")
@@ -209,53 +209,53 @@ Partial Public Class Form1
                 cmd = New MySqlCommand("USE " & DBName, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
 
-                Dim str6scpg As String = "CREATE TABLE " & TBscpg & vbCrLf
-                str6scpg &= "(" & vbCrLf
-                str6scpg &= "生产任务单号1 VARCHAR(8)," & vbCrLf
-                str6scpg &= "生产任务单号2 VARCHAR(8)," & vbCrLf 'D
-                str6scpg &= "生产任务单号3 VARCHAR(4)," & vbCrLf 'E
-                str6scpg &= "序号 INT(4)," & vbCrLf 'F
-                str6scpg &= "制单人 VARCHAR(10)," & vbCrLf 'G
-                str6scpg &= "制单日期 DATE," & vbCrLf 'H
-                str6scpg &= "审核人 VARCHAR(10)," & vbCrLf 'I
-                str6scpg &= "审核日期 DATE," & vbCrLf 'J
+                Dim sqlstr As String = "CREATE TABLE " & TBscpg & vbCrLf
+                sqlstr &= "(" & vbCrLf
+                sqlstr &= "生产任务单号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "生产任务单号2 VARCHAR(8)," & vbCrLf 'D
+                sqlstr &= "生产任务单号3 VARCHAR(4)," & vbCrLf 'E
+                sqlstr &= "序号 INT(4)," & vbCrLf 'F
+                sqlstr &= "制单人 VARCHAR(10)," & vbCrLf 'G
+                sqlstr &= "制单日期 DATE," & vbCrLf 'H
+                sqlstr &= "审核人 VARCHAR(10)," & vbCrLf 'I
+                sqlstr &= "审核日期 DATE," & vbCrLf 'J
 
-                str6scpg &= "关联任务序号 INT(4)," & vbCrLf 'K
+                sqlstr &= "关联任务序号 INT(4)," & vbCrLf 'K
 
-                str6scpg &= "编码1 VARCHAR(10)," & vbCrLf
-                str6scpg &= "编码2 VARCHAR(10)," & vbCrLf
-                str6scpg &= "编码3 VARCHAR(10)," & vbCrLf
-                str6scpg &= "编码4 VARCHAR(30)," & vbCrLf
-                str6scpg &= "编码5 VARCHAR(30)," & vbCrLf
-                str6scpg &= "编码6 VARCHAR(30)," & vbCrLf
-                str6scpg &= "编码7 VARCHAR(30)," & vbCrLf
-                str6scpg &= "编码8 VARCHAR(30)," & vbCrLf
-                str6scpg &= "编码9 VARCHAR(30)," & vbCrLf
-                str6scpg &= "编码10 VARCHAR(50)," & vbCrLf
-                str6scpg &= "编码11 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码1 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码2 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码3 VARCHAR(10)," & vbCrLf
+                sqlstr &= "编码4 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码5 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码6 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码7 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码8 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码9 VARCHAR(30)," & vbCrLf
+                sqlstr &= "编码10 VARCHAR(50)," & vbCrLf
+                sqlstr &= "编码11 VARCHAR(10)," & vbCrLf
 
-                str6scpg &= "工序说明 VARCHAR(50)," & vbCrLf
-                str6scpg &= "派发数量 INT(8)," & vbCrLf
-                str6scpg &= "计划完成日期 DATE," & vbCrLf
-                str6scpg &= "承接方 VARCHAR(10)," & vbCrLf
+                sqlstr &= "工序说明 VARCHAR(50)," & vbCrLf
+                sqlstr &= "派发数量 INT(8)," & vbCrLf
+                sqlstr &= "计划完成日期 DATE," & vbCrLf
+                sqlstr &= "承接方 VARCHAR(10)," & vbCrLf
 
-                str6scpg &= "完成数量 INT(8)," & vbCrLf
-                str6scpg &= "合格数量 INT(8)," & vbCrLf
-                str6scpg &= "次品数量 INT(8)," & vbCrLf
-                str6scpg &= "废品数量 INT(8)," & vbCrLf
+                sqlstr &= "完成数量 INT(8)," & vbCrLf
+                sqlstr &= "合格数量 INT(8)," & vbCrLf
+                sqlstr &= "次品数量 INT(8)," & vbCrLf
+                sqlstr &= "废品数量 INT(8)," & vbCrLf
 
-                str6scpg &= "实际完成日期 DATE," & vbCrLf
-                str6scpg &= "质检员 VARCHAR(10)," & vbCrLf
-                str6scpg &= "质检日期 DATE," & vbCrLf
+                sqlstr &= "实际完成日期 DATE," & vbCrLf
+                sqlstr &= "质检员 VARCHAR(10)," & vbCrLf
+                sqlstr &= "质检日期 DATE," & vbCrLf
 
                 '中间关联单号
-                str6scpg &= "关联入库单号1 VARCHAR(8)," & vbCrLf
-                str6scpg &= "关联入库单号2 VARCHAR(8)," & vbCrLf
+                sqlstr &= "关联入库单号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "关联入库单号2 VARCHAR(8)," & vbCrLf
                 ' Last column, so no trailing comma before ");".
-                str6scpg &= "关联入库单号3 VARCHAR(4)" & vbCrLf
-                str6scpg &= ");" & vbCrLf
+                sqlstr &= "关联入库单号3 VARCHAR(4)" & vbCrLf
+                sqlstr &= ");" & vbCrLf
 
-                cmd = New MySqlCommand(str6scpg, conn)
+                cmd = New MySqlCommand(sqlstr, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
 
                 MsgBox("已成功创建【生产派工表】")
@@ -275,35 +275,35 @@ Partial Public Class Form1
                 cmd = New MySqlCommand("USE " & DBName, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
 
-                Dim str6usercs As String = "CREATE TABLE " & TBusercs & vbCrLf
-                str6usercs &= "(" & vbCrLf
-                str6usercs &= "云服务器地址 VARCHAR(50)," & vbCrLf
+                Dim sqlstr As String = "CREATE TABLE " & TBusercs & vbCrLf
+                sqlstr &= "(" & vbCrLf
+                sqlstr &= "云服务器地址 VARCHAR(50)," & vbCrLf
 
-                str6usercs &= "考勤表标题 VARCHAR(50)," & vbCrLf
-                str6usercs &= "考勤表编号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "考勤表标题 VARCHAR(50)," & vbCrLf
+                sqlstr &= "考勤表编号1 VARCHAR(8)," & vbCrLf
 
-                str6usercs &= "销售单标题 VARCHAR(50)," & vbCrLf
-                str6usercs &= "销售单编号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "销售单标题 VARCHAR(50)," & vbCrLf
+                sqlstr &= "销售单编号1 VARCHAR(8)," & vbCrLf
 
-                str6usercs &= "入库单标题 VARCHAR(50)," & vbCrLf
-                str6usercs &= "入库单编号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "入库单标题 VARCHAR(50)," & vbCrLf
+                sqlstr &= "入库单编号1 VARCHAR(8)," & vbCrLf
 
-                str6usercs &= "出库单标题 VARCHAR(50)," & vbCrLf
-                str6usercs &= "出库单编号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "出库单标题 VARCHAR(50)," & vbCrLf
+                sqlstr &= "出库单编号1 VARCHAR(8)," & vbCrLf
 
-                str6usercs &= "申购单标题 VARCHAR(50)," & vbCrLf
-                str6usercs &= "申购单编号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "申购单标题 VARCHAR(50)," & vbCrLf
+                sqlstr &= "申购单编号1 VARCHAR(8)," & vbCrLf
 
-                str6usercs &= "生产任务单标题 VARCHAR(50)," & vbCrLf
-                str6usercs &= "生产任务单编号1 VARCHAR(8)," & vbCrLf
+                sqlstr &= "生产任务单标题 VARCHAR(50)," & vbCrLf
+                sqlstr &= "生产任务单编号1 VARCHAR(8)," & vbCrLf
 
-                str6usercs &= "生产派工单标题 VARCHAR(50)," & vbCrLf
+                sqlstr &= "生产派工单标题 VARCHAR(50)," & vbCrLf
                 ' Last column, so no trailing comma before ");".
-                str6usercs &= "生产派工单编号1 VARCHAR(8)" & vbCrLf
+                sqlstr &= "生产派工单编号1 VARCHAR(8)" & vbCrLf
 
-                str6usercs &= ");" & vbCrLf
+                sqlstr &= ");" & vbCrLf
 
-                cmd = New MySqlCommand(str6usercs, conn)
+                cmd = New MySqlCommand(sqlstr, conn)
                 RowsAffected = cmd.ExecuteNonQuery()
                 MsgBox("已成功创建【用户参数表】")
 
@@ -321,21 +321,20 @@ Partial Public Class Form1
         daUsercs.Fill(dtUsercs)
         ' This step runs even when the table already existed, and it inserts only when the table
         ' holds no rows, so clicking again never adds a second default row.
-        If dtUsercs.Rows.Count > 0 Then GoTo exi6t
+        If dtUsercs.Rows.Count > 0 Then GoTo Done
 
-        Dim str6userfIns As String = "INSERT INTO " & TBusercs
+        Dim sqlInsert As String = "INSERT INTO " & TBusercs
         ' The column list and the VALUES list pair up by position, so a column added here needs
         ' its value at the same place in the VALUES list.
-        str6userfIns &= "(云服务器地址, 考勤表标题, 考勤表编号1, 销售单标题, 销售单编号1, 入库单标题, 入库单编号1, 出库单标题, 出库单编号1, 申购单标题, 申购单编号1, 生产任务单标题, 生产任务单编号1, 生产派工单标题,生产派工单编号1)"
+        sqlInsert &= "(云服务器地址, 考勤表标题, 考勤表编号1, 销售单标题, 销售单编号1, 入库单标题, 入库单编号1, 出库单标题, 出库单编号1, 申购单标题, 申购单编号1, 生产任务单标题, 生产任务单编号1, 生产派工单标题,生产派工单编号1)"
         ' Each prefix must fit its 编号1 column of VARCHAR(8); the longest here, 'SCRWD' and
         ' 'SCPGD', are 5 characters.
-        Dim str6userfVals As String = "VALUES('请输入云服务器地址', '考勤表', 'KQB', '销售单', 'XSD', '入库单', 'RKD', '出库单', 'CKD', '申购单', 'SGD', '生产任务单', 'SCRWD', '生产派工单', 'SCPGD')"
-        Dim str6userfCmd As String = str6userfIns & str6userfVals
-        cmd = New MySqlCommand(str6userfCmd, conn)
+        Dim sqlValues As String = "VALUES('请输入云服务器地址', '考勤表', 'KQB', '销售单', 'XSD', '入库单', 'RKD', '出库单', 'CKD', '申购单', 'SGD', '生产任务单', 'SCRWD', '生产派工单', 'SCPGD')"
+        cmd = New MySqlCommand(sqlInsert & sqlValues, conn)
         RowsAffected = cmd.ExecuteNonQuery()
 
 ' Jump target used when the settings table already has a row.
-exi6t:
+Done:
 
     End Sub
 
