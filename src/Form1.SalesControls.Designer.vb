@@ -51,9 +51,6 @@ Partial Class Form1
     Friend WithEvents Button_Create_TBkhxxcc As Button
     Friend WithEvents GroupBox_XSBT As GroupBox
     Friend WithEvents TextBox_XSSHDZ As TextBox
-    Friend WithEvents invoiceAddressTextBox As TextBox
-    Friend WithEvents deliveryDateTextBox As TextBox
-    Friend WithEvents orderDateTextBox As TextBox
     Friend WithEvents Label45 As Label
     Friend WithEvents Label44 As Label
     Friend WithEvents Label43 As Label
