@@ -204,8 +204,6 @@ Partial Public Class Form1
                     cmd = New MySqlCommand("delete from " & TBkhxxcc & " where 序号 in (select 序号 from " & " (select * from " & TBkhxxcc & " where (小区名称,楼号,单元号,室号,业务员) in (select 小区名称,楼号,单元号,室号,业务员 from " & TBkhxxcc & " group by 小区名称,楼号,单元号,室号,业务员 having count(*) >1) and 序号 not in (select max(序号) from " & TBkhxxcc & " group by 小区名称,楼号,单元号,室号,业务员 having count(*)>1))a)" & Chr(13) & Chr(10), conn)
                     RowsAffected = cmd.ExecuteNonQuery()
 
-                    Dim mr As DBNull = DBNull.Value
-
                     ' After the delete above, each address keeps at most one row per salesman, so
                     ' a count above 1 here means several salesmen recorded the same room.
                     myDA = New MySqlDataAdapter("select * from " & TBkhxxcc & " where (小区名称,楼号,单元号,室号) in (select 小区名称,楼号,单元号,室号 from " & TBkhxxcc & " group by 小区名称,楼号,单元号,室号 having count(*) > 1) ORDER BY 小区名称 DESC, 楼号 ASC, 单元号 ASC, 室号 ASC", conn)

@@ -241,8 +241,7 @@ Partial Public Class Form1
     '删除当前记录
     Private Sub Button_DelOne_Click(sender As Object, e As EventArgs) Handles Button_XS_DelOne.Click
         ' Only the exact entry text below acts; any other selection in ComboBox_XS does nothing.
-        Dim str = ComboBox_XS.Text
-        Select Case str
+        Select Case ComboBox_XS.Text
             Case "销售——查询所有客户信息"
                 ' Only the user in position 0 of ComboBox_User may delete records. Any other
                 ' selection gets the permission warning.
@@ -256,7 +255,6 @@ Partial Public Class Form1
                         ' affects exactly one row. A result of 0 means no row had that 序号.
                         RowsAffected = cmd.ExecuteNonQuery()
                         If RowsAffected = 1 Then
-                            Dim n1 = ComboBox_XS.SelectedIndex
                             ' Nothing converts to 0 for an Integer, so this first moves the
                             ' selection to the first item. The next line then selects the query
                             ' entry again, and its SelectedIndexChanged handler calls Set_DQJM for
@@ -300,7 +298,6 @@ Partial Public Class Form1
     Private Sub Button_LRBM_OK_Click(sender As Object, e As EventArgs)
 
         DataGridView_KF1.Rows.Add() '添加一行
-        Dim n1 = DataGridView_KF1.Rows.Count
 
     End Sub
 
@@ -328,8 +325,7 @@ Partial Public Class Form1
     '录入编码表——上传前检查表中是否有有效数据
     Private Sub Button_KF_UP_Click(sender As Object, e As EventArgs) Handles Button_KF_UP.Click
         ' The entry text must match exactly; other entries fall through and do nothing.
-        Dim str = ComboBox_KF.Text
-        Select Case str
+        Select Case ComboBox_KF.Text
             Case "库房——录入编码表"
                 ' The grid's last row is left out of this count, so n1 = 0 means that row is the
                 ' only one present.
@@ -348,8 +344,7 @@ Partial Public Class Form1
 
     '浏览编码表——删除所选行
     Private Sub Button_KF_DelOne_Click(sender As Object, e As EventArgs)
-        Dim str = ComboBox_KF.Text
-        Select Case str
+        Select Case ComboBox_KF.Text
             Case "库房——浏览编码表"
                 MsgBox("此功能开发中……")
                 Exit Sub
