@@ -201,7 +201,7 @@ Partial Public Class Form1
                     ' and keep 12. The inner select is wrapped in the derived table "a" because
                     ' MySQL will not delete from a table that a direct subquery also reads. A row
                     ' with NULL in any of these columns never matches the tuple IN, so it is kept.
-                    cmd = New MySqlCommand("delete from " & TBkhxxcc & " where 序号 in (select 序号 from " & " (select * from " & TBkhxxcc & " where (小区名称,楼号,单元号,室号,业务员) in (select 小区名称,楼号,单元号,室号,业务员 from " & TBkhxxcc & " group by 小区名称,楼号,单元号,室号,业务员 having count(*) >1) and 序号 not in (select max(序号) from " & TBkhxxcc & " group by 小区名称,楼号,单元号,室号,业务员 having count(*)>1))a)" & Chr(13) & Chr(10), conn)
+                    cmd = New MySqlCommand("delete from " & TBkhxxcc & " where 序号 in (select 序号 from " & " (select * from " & TBkhxxcc & " where (小区名称,楼号,单元号,室号,业务员) in (select 小区名称,楼号,单元号,室号,业务员 from " & TBkhxxcc & " group by 小区名称,楼号,单元号,室号,业务员 having count(*) >1) and 序号 not in (select max(序号) from " & TBkhxxcc & " group by 小区名称,楼号,单元号,室号,业务员 having count(*)>1))a)" & vbCrLf, conn)
                     RowsAffected = cmd.ExecuteNonQuery()
 
                     ' After the delete above, each address keeps at most one row per salesman, so

@@ -283,9 +283,8 @@ Partial Public Class Form1
 
     End Sub
     Private Sub TextBox_PW_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_PW.KeyPress
-        ' ChrW(13) is the Enter key, so pressing Enter in the password box acts like clicking the
-        ' verification-code button.
-        If e.KeyChar = ChrW(13) Then
+        ' Pressing Enter in the password box acts like clicking the verification-code button.
+        If e.KeyChar = ControlChars.Cr Then
             '回车
             Button_GetYZM.PerformClick() '点击获取验证码按钮
         End If
