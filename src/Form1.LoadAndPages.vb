@@ -43,7 +43,7 @@ Partial Public Class Form1
     ''' including the "——" separator.
     ''' </summary>
     Private Sub Set_DQJM()
-        Dim f As String
+        Dim sqlstr As String
 
         Close_AllForm()
 
@@ -159,12 +159,12 @@ Partial Public Class Form1
                 ' Index 0 in the user list sees every customer record; any other user sees only
                 ' rows whose 业务员 equals the signed-in full name.
                 If ComboBox_User.SelectedIndex = 0 Then
-                    f = "select * from " & TBkhxx
+                    sqlstr = "select * from " & TBkhxx
                 Else
-                    f = "select * from " & TBkhxx & " where " & "业务员" & " = " & "@yw"
+                    sqlstr = "select * from " & TBkhxx & " where " & "业务员" & " = " & "@yw"
                 End If
 
-                Dim myDA = New MySqlDataAdapter(f, conn)
+                Dim myDA = New MySqlDataAdapter(sqlstr, conn)
                 myDA.SelectCommand.Parameters.AddWithValue("@yw", Sign_FullName)
 
                 Dim dt = New DataTable

@@ -11,9 +11,9 @@ Partial Public Class Form1
     Private Sub Button_GetYZM_Click(sender As Object, e As EventArgs) Handles Button_GetYZM.Click
         Label_Link.Text = ""
         If conn IsNot Nothing Then conn.Close() '如果已经连接数据库，则先关闭
-        Dim Pse As String = String.Format("server={0};user id={1}; password={2}; database=mysql; pooling=false", TextBox_MYSQL.Text, ComboBox_User.Text, TextBox_PW.Text)
+        Dim ConnStr As String = String.Format("server={0};user id={1}; password={2}; database=mysql; pooling=false", TextBox_MYSQL.Text, ComboBox_User.Text, TextBox_PW.Text)
         Try   '先连接服务器，再搜索数据库
-            conn = New MySqlConnection(Pse)
+            conn = New MySqlConnection(ConnStr)
             conn.Open()
             Label_Link.Text = "已连接服务器"
             Label_Link.ForeColor = Color.Green
@@ -119,9 +119,9 @@ Partial Public Class Form1
         End If
         Label_Link.Text = ""
         If conn IsNot Nothing Then conn.Close() '如果已经连接数据库，则先关闭
-        Dim Pse As String = String.Format("server={0};user id={1}; password={2}; database=mysql; pooling=false", TextBox_MYSQL.Text, ComboBox_User.Text, TextBox_PW.Text)
+        Dim ConnStr As String = String.Format("server={0};user id={1}; password={2}; database=mysql; pooling=false", TextBox_MYSQL.Text, ComboBox_User.Text, TextBox_PW.Text)
         Try   '先连接服务器，再搜索数据库
-            conn = New MySqlConnection(Pse)
+            conn = New MySqlConnection(ConnStr)
             conn.Open()
             Label_Link.Text = "已连接数据库"
             Label_Link.ForeColor = Color.Green

@@ -85,7 +85,7 @@ Partial Public Class Form1
                         Try
                             ' The name is kept before the refresh below, so the mail names the
                             ' deleted account even if the refresh changes the combo text.
-                            Dim temp As String = ComboBox_User2.Text
+                            Dim deletedUser As String = ComboBox_User2.Text
                             cmd = New MySqlCommand("DROP USER '" & MySqlHelper.EscapeString(ComboBox_User2.Text) & "'@'%';", conn)
                             RowsAffected = cmd.ExecuteNonQuery()
                             cmd = New MySqlCommand("DELETE FROM " & TBuser & " WHERE 用户帐号 = @UserName;", conn)
@@ -95,7 +95,7 @@ Partial Public Class Form1
                             Button_QX.PerformClick()
                             ' TextBox_MailToAdd still holds the address shown for the deleted
                             ' user, so the notice goes there.
-                            SendMail(Sign_MailFromSmtp, Sign_MailFromAdd, Sign_MailFromPW, TextBox_MailToAdd.Text, "用户‘" & temp & "’已被删除！", Sign_GSMC, Nothing)
+                            SendMail(Sign_MailFromSmtp, Sign_MailFromAdd, Sign_MailFromPW, TextBox_MailToAdd.Text, "用户‘" & deletedUser & "’已被删除！", Sign_GSMC, Nothing)
                             MsgBox("已删除并通知该用户！")
                         Catch ex As Exception
                             MsgBox("操作失败")

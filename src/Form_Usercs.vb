@@ -28,10 +28,10 @@ Public Class Form_Usercs
 
         ' Each save inserts a new row rather than updating one. The column list here and the
         ' VALUES list below pair up by position, so both must change together.
-        Dim container1 As String = "INSERT INTO " & TBusercs & "(云服务器地址, 考勤表标题, 考勤表编号1, 销售单标题, 销售单编号1, 入库单标题, 入库单编号1, 出库单标题, 出库单编号1, 申购单标题, 申购单编号1, 生产任务单标题, 生产任务单编号1, 生产派工单标题,生产派工单编号1)"
-        Dim container2 As String = "VALUES" & "(@server, @kqb_bt, @kqb_bh1, @xsd_bt, @xsd_bh1, @rkd_bt, @rkd_bh1, @ckd_bt, @ckd_bh1, @sgd_bt, @sgd_bh1, @scrwd_bt, @scrwd_bh1, @scpgd_bt, @scpgd_bh1)"
+        Dim sqlInsert As String = "INSERT INTO " & TBusercs & "(云服务器地址, 考勤表标题, 考勤表编号1, 销售单标题, 销售单编号1, 入库单标题, 入库单编号1, 出库单标题, 出库单编号1, 申购单标题, 申购单编号1, 生产任务单标题, 生产任务单编号1, 生产派工单标题,生产派工单编号1)"
+        Dim sqlValues As String = "VALUES" & "(@server, @kqb_bt, @kqb_bh1, @xsd_bt, @xsd_bh1, @rkd_bt, @rkd_bh1, @ckd_bt, @ckd_bh1, @sgd_bt, @sgd_bh1, @scrwd_bt, @scrwd_bh1, @scpgd_bt, @scpgd_bh1)"
 
-        cmd = New MySql.Data.MySqlClient.MySqlCommand(container1 & container2, conn)
+        cmd = New MySql.Data.MySqlClient.MySqlCommand(sqlInsert & sqlValues, conn)
         cmd.Parameters.AddWithValue("@server", TextBox_Server.Text)
         cmd.Parameters.AddWithValue("@kqb_bt", TextBox_kqb_bt.Text)
         cmd.Parameters.AddWithValue("@kqb_bh1", TextBox_kqb_bh1.Text)
