@@ -365,7 +365,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Child forms are closed together with the main form.
     ''' </summary>
-    Private Sub Form_Com_FormClosing(sender As Object, e As EventArgs) Handles Me.FormClosing
+    Private Sub Form1_FormClosing(sender As Object, e As EventArgs) Handles Me.FormClosing
         Close_AllForm()
     End Sub
 

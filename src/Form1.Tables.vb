@@ -239,7 +239,7 @@ Partial Public Class Form1
     End Sub
 
     '删除当前记录
-    Private Sub Button_DelOne_Click(sender As Object, e As EventArgs) Handles Button_XS_DelOne.Click
+    Private Sub Button_XS_DelOne_Click(sender As Object, e As EventArgs) Handles Button_XS_DelOne.Click
         ' Only the exact entry text below acts; any other selection in ComboBox_XS does nothing.
         Select Case ComboBox_XS.Text
             Case "销售——查询所有客户信息"

@@ -348,7 +348,7 @@ Partial Public Class Form1
         '
     End Sub
     '
-    Private Sub Button_Append_Click(sender As Object, e As EventArgs) Handles Button_XSKH_Append.Click
+    Private Sub Button_XSKH_Append_Click(sender As Object, e As EventArgs) Handles Button_XSKH_Append.Click
         DataGridView_XS1.Rows.Add()
         ' After Rows.Add the placeholder is still last, so the new row sits at Count - 2. For
         ' example, Count 3 writes to index 1 and gets serial 2.
